@@ -1,0 +1,55 @@
+Partial Class Panel_LCM
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Group5688 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pic5688LCM As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688_LCM As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688_LABEL As System.Windows.Forms.PictureBox
+    Friend WithEvents PowerButtonLCM5688 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_SYNELIN_LOGO As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_btnPREV As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnOFF As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnALL As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_ALL As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_RECALL As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_OFF As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_ENTER As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_EDID As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_LOCK As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_MEMORY As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_btnEDID As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnLOCK As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnSAVE As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnPLAY As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_DestLine As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_DESTINATION2 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_DESTINATION1 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_SOURCE2 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_SourceLine As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_SOURCE1 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_btnS8 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS2 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS3 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS4 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS5 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS6 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS7 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnS1 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD8 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD2 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD3 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD4 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD5 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD6 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD7 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_btnD1 As System.Windows.Forms.Button
+    Friend WithEvents b5688LCM_Light02 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light03 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light04 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light05 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light06 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light07 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light08 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_Light01 As System.Windows.Forms.PictureBox
+    Friend WithEvents b5688LCM_D1 As System.Windows.Forms.PictureBox
+End Class
