@@ -30,6 +30,103 @@ Partial Public Class SwitchAP1
 
     End Sub
 
+    ''' <summary>
+    ''' Key as Line: input LineInR was clicked. With an output selected it becomes that output's
+    ''' pending route, which PLAY then sends; otherwise the input is selected and the line follows
+    ''' the pointer from it.
+    ''' </summary>
+    Private Sub LineInAllx()
+        LineInOffx()
+        If LineOutDel > 0 Then
+            outr2(LineOutDel - 1) = LineInR
+            LineInR = 0
+            LineOutR = 0
+            LineR = 0
+            LineOutOffx()
+        Else
+            LineOutR = 0
+            LineR = 1
+            InOutStX = 0
+            InOutStY = LineInY(LineInR - 1)
+            LineIn1xxx()
+        End If
+        g = PictureBox3.CreateGraphics
+        PictureBox3.Refresh()
+        LineRed()
+        LineBlue()
+    End Sub
+
+    ''' <summary>
+    ''' Key as Line: output LineOutR was clicked. In ALL mode it toggles that output in the ALL
+    ''' layout. With an input selected the pair becomes a pending route; otherwise the output is
+    ''' selected, or deselected when it was the selected one.
+    ''' </summary>
+    Private Sub LineOutAllx()
+        If ALLPress Then
+            If outr1(LineOutR - 1) <> 0 Or outr2(LineOutR - 1) <> 0 Then
+                outr1(LineOutR - 1) = 0
+                outr2(LineOutR - 1) = 0
+            Else
+                outr1(LineOutR - 1) = Finalimage
+                outr2(LineOutR - 1) = Finalimage
+            End If
+            PictureBox3.Refresh()
+            LineRed()
+            Exit Sub
+        End If
+        If LineInR > 0 Then
+            outr2(LineOutR - 1) = LineInR
+            LineInR = 0
+            LineOutR = 0
+            LineR = 0
+            LineOutDel = 0
+        ElseIf LineOutDel = LineOutR Then
+            LineOutR = 0
+            LineR = 0
+            LineOutDel = 0
+        Else
+            LineOutDel = LineOutR
+            LineR = 1
+            InOutStX = 210
+            InOutStY = LineOutY(LineOutR - 1)
+        End If
+        LineInOffx()
+        LineOutOffx()
+        LineIn1xxx()
+        g = PictureBox3.CreateGraphics
+        PictureBox3.Refresh()
+        LineRed()
+        LineBlue()
+    End Sub
+
+    ''' <summary>
+    ''' Greens the selected input and the inputs routed to the selected output.
+    ''' </summary>
+    Private Sub LineIn1xAll_MouseLeave()
+        If LineInR > 0 Then LineINAlls(LineInR - 1).BackgroundImage = InImageGreen.Images(LineInR + 7)
+        If LineOutDel > 0 Then
+            For Each n As Integer In New Integer() {outr1(LineOutDel - 1), outr2(LineOutDel - 1)}
+                If n >= 1 And n <= 8 Then LineINAlls(n - 1).BackgroundImage = InImageGreen.Images(n + 7)
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Greens the clicked output and the selected output.
+    ''' </summary>
+    Private Sub LineOut1xAll_MouseLeave()
+        If LineOutR > 0 Then LineOutAlls(LineOutR - 1).BackgroundImage = OutImageGreen.Images(LineOutR + 7)
+        If LineOutDel > 0 Then LineOutAlls(LineOutDel - 1).BackgroundImage = OutImageGreen.Images(LineOutDel + 7)
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the green highlights of both columns over whatever images they show.
+    ''' </summary>
+    Private Sub LineIn1xxx()
+        LineIn1xAll_MouseLeave()
+        LineOut1xAll_MouseLeave()
+    End Sub
+
     Private Sub PictureBox3_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.MouseEnter
         ' Lines drawn through CreateGraphics are not kept. Refresh wipes them, so red and blue are
         ' redrawn on each entry.
@@ -131,7 +228,7 @@ Partial Public Class SwitchAP1
         RightKeys_Enable()
         DeviceName = "3877"
         tmrSBPD.Enabled = False
-        Panel.Show()
+        Panel_LCM.Show()
         Me.Hide()
 
     End Sub
@@ -140,7 +237,7 @@ Partial Public Class SwitchAP1
         RightKeys_Enable()
         DeviceName = "1616"
         tmrSBPD.Enabled = False
-        Panel.Show()
+        Panel_LCM.Show()
         Me.Hide()
 
     End Sub
@@ -149,7 +246,7 @@ Partial Public Class SwitchAP1
 
         DeviceName = "8807"
 
-        Panel.Show()
+        Panel_LCM.Show()
         Me.Hide()
 
     End Sub

@@ -979,6 +979,13 @@ vboxerr:
     End Sub
 
     Dim mouse_offset As Point
+
+    ''' <summary>
+    ''' Records where the picture was grabbed, relative to the form's corner, for the drag above.
+    ''' </summary>
+    Private Sub Pic5688_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mouse_offset = New Point(MousePosition.X - Left, MousePosition.Y - Top)
+    End Sub
     ''' <summary>
     ''' Sends "HDBaseT&lt;channel&gt; 01;" and sets the button from the SB5680 reply. With no reply
     ''' within the limit, the button keeps whatever OK was about to apply.
