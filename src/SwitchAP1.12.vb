@@ -258,7 +258,6 @@ Partial Public Class SwitchAP1
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
 
         valL = False
         LL = ""
@@ -333,7 +332,6 @@ Fix:
         End If
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
 
 
         ' If the device is already on, the button is only updated and no power frame is sent.
@@ -477,7 +475,6 @@ Fix:
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         ' Cleared first so that a timeout or an unmatched reply leaves PowerStaus empty.
         ' NewPotocole_SendPower then sends neither frame.
@@ -549,7 +546,6 @@ Fix:
         Dim Tcheck As Object, i As Integer, T As String
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         LL = ""
         Tcheck = 0
@@ -631,7 +627,6 @@ Fix:
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         LL = ""
         Tcheck = 0
@@ -721,7 +716,6 @@ Fix:
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         LL = ""
         Tcheck = 0
@@ -773,7 +767,6 @@ Fix:
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         LL = ""
         Tcheck = 0
@@ -857,7 +850,6 @@ Fix:
         Runningcommand = True
         On Error GoTo Fix
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         valL = False
         LL = ""
         Tcheck = 0
@@ -923,7 +915,6 @@ Fix:
         On Error GoTo Fix
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         ' All input and output labels are reset to their plain images before routing starts.
         LineInOffx()
         LineOutOffx()

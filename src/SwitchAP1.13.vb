@@ -9,9 +9,6 @@ Partial Public Class SwitchAP1
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        ' The serial DataReceived event is raised once at least this many bytes are buffered, so a
-        ' threshold of 1 reports every byte.
-        SerialPort1.ReceivedBytesThreshold = 1
         LineInOffx()
         LineOutOffx()
         cmd3sts = False
@@ -88,7 +85,6 @@ Errore:
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         cmd3sts = False
         LL = ""
         Dim wrd1 As Object
@@ -186,7 +182,6 @@ Errore:
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         cmd3sts = False
         LL = ""
         Dim wrd1 As Object
@@ -264,7 +259,6 @@ Errore:
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         cmd3sts = False
         LL = ""
         Dim wrd1 As Object
@@ -315,7 +309,6 @@ Errore:
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         cmd3sts = False
         LL = ""
         Dim wrd1 As Object
@@ -366,7 +359,6 @@ Errore:
         Runningcommand = True
         On Error GoTo Errore
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         cmd3sts = False
         LL = ""
         Dim wrd1 As Object
@@ -437,7 +429,6 @@ Errore:
         On Error GoTo Errore
         Runningcommand = True
         COMPortON()
-        SerialPort1.ReceivedBytesThreshold = 1
         LineInOffx()
         LineOutOffx()
         cmd3sts = False

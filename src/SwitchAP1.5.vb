@@ -475,8 +475,6 @@ L0:
         On Error GoTo L0
 
         Call COMPortON()
-        ' With a threshold of 1, DataReceived fires as soon as one byte is waiting.
-        SerialPort1.ReceivedBytesThreshold = 1
         CommandCheck = False
         LL = ""
 

@@ -639,9 +639,6 @@ L0:
         On Error GoTo L0
         If Check_Link = True Then
             COMPortON()
-            ' A threshold of 1 raises DataReceived for every byte, so LL can change while the wait
-            ' loop below is running.
-            SerialPort1.ReceivedBytesThreshold = 1
             Check3 = False
             ' LL is emptied before sending so that a reply left over from an earlier command
             ' cannot satisfy the wait.

@@ -39,10 +39,35 @@ Friend Module Ui
         Return main
     End Function
 
-    ''' <summary>Lets queued messages run for a while, as the program's own waits do.</summary>
-    Friend Sub Pump(ByVal milliseconds As Integer)
+    ''' <summary>Runs the steps with the switch's stand-in answering on this machine.</summary>
+    Friend Sub WithDevice(ByVal name As String, ByVal steps As Action(Of Global.Device.Switch))
+        Dim device As New Global.Device.Switch(name)
+        device.Start()
+        Try
+            Run(Settings, Sub() steps(device))
+        Finally
+            device.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>Connects the main window over Ethernet as a user does (J2): Ethernet Setting,
+    ''' Search, check the device, Connect.</summary>
+    Friend Function Connect(ByVal main As SwitchAP.SwitchAP1) As SwitchAP.EthernetSettings
+        main.EthernetSettingToolStripMenuItem.PerformClick()
+        Dim ethernet = SwitchAP.My.MyProject.Forms.EthernetSettings
+        ethernet.cmdSearch.PerformClick()
+        PumpUntil(Function() ethernet.clst_IPList.Items.Count > 0)
+        ethernet.clst_IPList.SelectedIndex = 0
+        ethernet.clst_IPList.SetItemChecked(0, True)
+        ethernet.cmdTCP_Connect.PerformClick()
+        PumpUntil(Function() ethernet.txtShow_Connect_Status.Text = "Connected")
+        Return ethernet
+    End Function
+
+    ''' <summary>Lets queued messages run until the condition holds, for 3 s at most.</summary>
+    Friend Sub PumpUntil(ByVal condition As Func(Of Boolean))
         Dim start As Integer = Environment.TickCount
-        Do While Environment.TickCount - start < milliseconds
+        Do Until condition() OrElse Environment.TickCount - start > 3000
             Application.DoEvents()
             Thread.Sleep(5)
         Loop

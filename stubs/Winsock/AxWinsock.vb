@@ -44,7 +44,7 @@ Namespace AxMSWinsockLib
         Private udp As UdpClient
         Private tcp As TcpClient
         Private ReadOnly received As New ConcurrentQueue(Of Byte())
-        Private context As SynchronizationContext
+        Private owner As Control
 
         Public Sub New()
             Visible = False
@@ -66,7 +66,7 @@ Namespace AxMSWinsockLib
         End Property
 
         Public Sub Bind()
-            context = SynchronizationContext.Current
+            owner = FindForm()
             udp = New UdpClient(LocalPort)
             udp.EnableBroadcast = True
             Dim t As New Thread(AddressOf ReceiveUdp)
@@ -75,7 +75,7 @@ Namespace AxMSWinsockLib
         End Sub
 
         Public Sub Connect()
-            context = SynchronizationContext.Current
+            owner = FindForm()
             tcp = New TcpClient()
             CtlState = MSWinsockLib.StateConstants.sckConnecting
             Dim t As New Thread(AddressOf ConnectTcp)
@@ -148,12 +148,18 @@ Namespace AxMSWinsockLib
             Raise(Sub() RaiseEvent DataArrival(Me, New DMSWinsockControlEvents_DataArrivalEvent(bytes.Length)))
         End Sub
 
+        ''' <summary>Queues the event on the form's thread, as the control's messages were.</summary>
         Private Sub Raise(ByVal handler As Action)
-            If context IsNot Nothing Then
-                context.Post(Sub(s) handler(), Nothing)
-            Else
-                FindForm().BeginInvoke(handler)
+            owner.BeginInvoke(handler)
+        End Sub
+
+        ''' <summary>A control that goes away gives its sockets back.</summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                Close()
+                If udp IsNot Nothing Then udp.Close()
             End If
+            MyBase.Dispose(disposing)
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
