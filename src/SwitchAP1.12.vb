@@ -866,7 +866,7 @@ Fix:
         Time = Environment.TickCount
         Do
 
-            valL = LL Like DeviceName & "00;"
+            valL = LL Like DeviceName & " 00;"
             If valL = True Then
                 g = PictureBox3.CreateGraphics
                 ' outr1 holds a 1-based input number, so it is shifted down for the LineInY index.
@@ -885,7 +885,7 @@ Fix:
             End If
 
 
-            valL = LL Like DeviceName & "01;"
+            valL = LL Like DeviceName & " 01;"
 
             If valL = True Then
                 Exit Do

@@ -662,17 +662,16 @@ L0:
                 If LL = DeviceName & " 00" & ";" Then
                     Dim gx As Graphics
                     gx = PictureBox3.CreateGraphics
-                    ' The line and the COut row use LineOutDel rather than Cmout, so LineOutDel
-                    ' must name the same output when this runs. Its outr1 entry must be 1 to 8,
-                    ' because it is used minus one as an index.
-                    gx.DrawLine(Penblue, 0, LineInY(outr1(LineOutDel - 1) - 1), 210, LineOutY(LineOutDel - 1))
+                    ' The line and the COut row are those of output Cmout. Its outr1 entry must be
+                    ' 1 to 8, because it is used minus one as an index.
+                    gx.DrawLine(Penblue, 0, LineInY(outr1(Cmout - 1) - 1), 210, LineOutY(Cmout - 1))
                     For j = 0 To 7
-                        COut(LineOutDel - 1, j).Image = My.Resources.z324
+                        COut(Cmout - 1, j).Image = My.Resources.z324
                     Next
-                    COut(LineOutDel - 1, outr1(LineOutDel - 1) - 1).Image = My.Resources.z323
+                    COut(Cmout - 1, outr1(Cmout - 1) - 1).Image = My.Resources.z323
                     ' Clearing outr2 marks the output as confirmed. Error paths drop from outr1
                     ' only the outputs whose outr2 is still above zero.
-                    outr2(LineOutDel - 1) = 0
+                    outr2(Cmout - 1) = 0
                     Exit Do
                 ElseIf LL = DeviceName & " 01" & ";" Then
                     Exit Do

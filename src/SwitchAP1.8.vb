@@ -158,7 +158,7 @@ PortERR:
                 outr1(0) = 0
                 i1o1.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 ' Any other input replaces the previous one on this output, since outr1 holds one
                 ' input per output. CrosspointOutSet1 is then called for output 1.
@@ -187,7 +187,7 @@ PortERR:
                 outr1(0) = 0
                 i2o1.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(0) = 2
                 CrosspointOutSet1()
@@ -210,7 +210,7 @@ PortERR:
             outr1(0) = 0
             Me.i3o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 3
             CrosspointOutSet1()
@@ -229,7 +229,7 @@ PortERR:
             outr1(0) = 0
             Me.i4o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 4
             CrosspointOutSet1()
@@ -248,7 +248,7 @@ PortERR:
             outr1(0) = 0
             Me.i5o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 5
             CrosspointOutSet1()
@@ -267,7 +267,7 @@ PortERR:
             outr1(0) = 0
             Me.i6o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 6
             CrosspointOutSet1()
@@ -286,7 +286,7 @@ PortERR:
             outr1(0) = 0
             Me.i7o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 7
             CrosspointOutSet1()
@@ -309,7 +309,7 @@ PortERR:
             outr1(0) = 0
             Me.i8o1.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(0) = 8
             CrosspointOutSet1()
@@ -335,7 +335,7 @@ PortERR:
                 outr1(1) = 0
                 Me.i1o2.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(1) = 1
                 CrosspointOutSet2()
@@ -358,7 +358,7 @@ PortERR:
                 outr1(1) = 0
                 Me.i2o2.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(1) = 2
                 CrosspointOutSet2()
@@ -381,7 +381,7 @@ PortERR:
             outr1(1) = 0
             Me.i3o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 3
             CrosspointOutSet2()
@@ -400,7 +400,7 @@ PortERR:
             outr1(1) = 0
             Me.i4o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 4
             CrosspointOutSet2()
@@ -419,7 +419,7 @@ PortERR:
             outr1(1) = 0
             Me.i5o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 5
             CrosspointOutSet2()
@@ -438,7 +438,7 @@ PortERR:
             outr1(1) = 0
             Me.i6o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 6
             CrosspointOutSet2()
@@ -457,7 +457,7 @@ PortERR:
             outr1(1) = 0
             Me.i7o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 7
             CrosspointOutSet2()
@@ -476,7 +476,7 @@ PortERR:
             outr1(1) = 0
             Me.i8o2.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(1) = 8
             CrosspointOutSet2()
@@ -502,7 +502,7 @@ PortERR:
                 outr1(2) = 0
                 Me.i1o3.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(2) = 1
                 CrosspointOutSet3()
@@ -525,7 +525,7 @@ PortERR:
                 outr1(2) = 0
                 Me.i2o3.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(2) = 2
                 CrosspointOutSet3()
@@ -548,7 +548,7 @@ PortERR:
             outr1(2) = 0
             Me.i3o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 3
             CrosspointOutSet3()
@@ -567,7 +567,7 @@ PortERR:
             outr1(2) = 0
             Me.i4o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 4
             CrosspointOutSet3()
@@ -586,7 +586,7 @@ PortERR:
             outr1(2) = 0
             Me.i5o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 5
             CrosspointOutSet3()
@@ -605,7 +605,7 @@ PortERR:
             outr1(2) = 0
             Me.i6o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 6
             CrosspointOutSet3()
@@ -624,7 +624,7 @@ PortERR:
             outr1(2) = 0
             Me.i7o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 7
             CrosspointOutSet3()
@@ -643,7 +643,7 @@ PortERR:
             outr1(2) = 0
             Me.i8o3.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(2) = 8
             CrosspointOutSet3()
@@ -669,7 +669,7 @@ PortERR:
                 outr1(3) = 0
                 Me.i1o4.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(3) = 1
                 CrosspointOutSet4()
@@ -692,7 +692,7 @@ PortERR:
                 outr1(3) = 0
                 Me.i2o4.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(3) = 2
                 CrosspointOutSet4()
@@ -715,7 +715,7 @@ PortERR:
             outr1(3) = 0
             Me.i3o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 3
             CrosspointOutSet4()
@@ -734,7 +734,7 @@ PortERR:
             outr1(3) = 0
             Me.i4o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 4
             CrosspointOutSet4()
@@ -753,7 +753,7 @@ PortERR:
             outr1(3) = 0
             Me.i5o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 5
             CrosspointOutSet4()
@@ -772,7 +772,7 @@ PortERR:
             outr1(3) = 0
             Me.i6o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 6
             CrosspointOutSet4()
@@ -791,7 +791,7 @@ PortERR:
             outr1(3) = 0
             Me.i7o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 7
             CrosspointOutSet4()
@@ -810,7 +810,7 @@ PortERR:
             outr1(3) = 0
             Me.i8o4.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(3) = 8
             CrosspointOutSet4()
@@ -835,7 +835,7 @@ PortERR:
                 outr1(4) = 0
                 Me.i1o5.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(4) = 1
                 CrosspointOutSet5()
@@ -858,7 +858,7 @@ PortERR:
                 outr1(4) = 0
                 Me.i2o5.Image = My.Resources.z324
                 KBC.Refresh()
-                Exit Sub
+                RunCommand = False
             Else
                 outr1(4) = 2
                 CrosspointOutSet5()
@@ -881,7 +881,7 @@ PortERR:
             outr1(4) = 0
             Me.i3o5.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(4) = 3
             CrosspointOutSet5()
@@ -900,7 +900,7 @@ PortERR:
             outr1(4) = 0
             Me.i4o5.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(4) = 4
             CrosspointOutSet5()
@@ -919,7 +919,7 @@ PortERR:
             outr1(4) = 0
             Me.i5o5.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(4) = 5
             CrosspointOutSet5()
@@ -938,7 +938,7 @@ PortERR:
             outr1(4) = 0
             Me.i6o5.Image = My.Resources.z324
             KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(4) = 6
             CrosspointOutSet5()

@@ -22,12 +22,11 @@ Partial Public Class SwitchAP1
         ' Clicking the crosspoint that is already routed clears the route instead.
         If outr1(4) = 7 Then
             ' Clearing changes only the stored route and this one button image. No SendOutr1C call
-            ' is made on this path. RunCommand is still set when the Sub exits, so the check above
-            ' consumes the next click.
+            ' is made on this path, and RunCommand is released so the next click is taken.
             outr1(4) = 0
             i7o5.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             ' Store the new input before the call, because CrosspointOutSet5 reads outr1(4) to
             ' pick the button to light and sends output 5. Example: with outr1(4) = 3, clicking
@@ -51,7 +50,7 @@ Partial Public Class SwitchAP1
             outr1(4) = 0
             i8o5.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(4) = 8
             CrosspointOutSet5()
@@ -78,7 +77,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i1o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 1
             CrosspointOutSet6()
@@ -103,7 +102,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i2o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 2
             CrosspointOutSet6()
@@ -122,7 +121,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i3o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 3
             CrosspointOutSet6()
@@ -138,7 +137,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i4o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 4
             CrosspointOutSet6()
@@ -154,7 +153,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i5o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 5
             CrosspointOutSet6()
@@ -170,7 +169,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i6o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 6
             CrosspointOutSet6()
@@ -186,7 +185,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i7o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 7
             CrosspointOutSet6()
@@ -202,7 +201,7 @@ Partial Public Class SwitchAP1
             outr1(5) = 0
             i8o6.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(5) = 8
             CrosspointOutSet6()
@@ -227,7 +226,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i1o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 1
             CrosspointOutSet7()
@@ -252,7 +251,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i2o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 2
             CrosspointOutSet7()
@@ -269,7 +268,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i3o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 3
             CrosspointOutSet7()
@@ -286,7 +285,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i4o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 4
             CrosspointOutSet7()
@@ -303,7 +302,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i5o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 5
             CrosspointOutSet7()
@@ -319,7 +318,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i6o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 6
             CrosspointOutSet7()
@@ -335,7 +334,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i7o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 7
             CrosspointOutSet7()
@@ -351,7 +350,7 @@ Partial Public Class SwitchAP1
             outr1(6) = 0
             i8o7.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(6) = 8
             CrosspointOutSet7()
@@ -376,7 +375,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i1o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 1
             CrosspointOutSet8()
@@ -400,7 +399,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i2o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 2
             CrosspointOutSet8()
@@ -416,7 +415,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i3o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 3
             CrosspointOutSet8()
@@ -433,7 +432,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i4o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 4
             CrosspointOutSet8()
@@ -449,7 +448,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i5o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 5
             CrosspointOutSet8()
@@ -465,7 +464,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i6o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 6
             CrosspointOutSet8()
@@ -481,7 +480,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i7o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 7
             CrosspointOutSet8()
@@ -497,7 +496,7 @@ Partial Public Class SwitchAP1
             outr1(7) = 0
             i8o8.Image = My.Resources.z324
             Me.KBC.Refresh()
-            Exit Sub
+            RunCommand = False
         Else
             outr1(7) = 8
             CrosspointOutSet8()

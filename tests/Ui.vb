@@ -23,12 +23,35 @@ Friend Module Ui
                                     failure = ex
                                 Finally
                                     Environment.CurrentDirectory = before
+                                    Restart()
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         t.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Leaves the program as a new start finds it: no forms, the globals unset.</summary>
+    Private Sub Restart()
+        Dim forms As Object = SwitchAP.My.MyProject.Forms
+        For Each field In forms.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+            Dim form = TryCast(field.GetValue(forms), Form)
+            If form IsNot Nothing Then
+                form.Dispose()
+                field.SetValue(forms, Nothing)
+            End If
+        Next
+        For Each field In GetType(SwitchAP.Module1).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public)
+            Dim value As Object = field.GetValue(Nothing)
+            If TypeOf value Is Array Then
+                field.SetValue(Nothing, Array.CreateInstance(field.FieldType.GetElementType(), CType(value, Array).Length))
+            ElseIf field.FieldType.IsValueType Then
+                field.SetValue(Nothing, Activator.CreateInstance(field.FieldType))
+            Else
+                field.SetValue(Nothing, Nothing)
+            End If
+        Next
     End Sub
 
     ''' <summary>The main window as the program makes it: the default instance, shown.</summary>
@@ -63,6 +86,19 @@ Friend Module Ui
         PumpUntil(Function() ethernet.txtShow_Connect_Status.Text = "Connected")
         Return ethernet
     End Function
+
+    ''' <summary>The main window connected over Ethernet, with the switch powered on.</summary>
+    Friend Function PoweredWindow() As SwitchAP.SwitchAP1
+        Dim main = MainWindow()
+        Connect(main).Close()
+        main.PowerButton.PerformClick()
+        Return main
+    End Function
+
+    ''' <summary>A mouse click on a control that offers no PerformClick, such as a label.</summary>
+    Friend Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>Lets queued messages run until the condition holds, for 3 s at most.</summary>
     Friend Sub PumpUntil(ByVal condition As Func(Of Boolean))
