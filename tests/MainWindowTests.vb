@@ -139,4 +139,25 @@ Public Class MainWindowTests
                 Assert.Equal(7, device.Presets(0, 1))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub J17_DoubleClickNamesALine()
+        Ui.Run(Ui.Settings,
+            Sub()
+                Dim main = Ui.MainWindow()
+                Dim naming = SwitchAP.My.MyProject.Forms.InOutName
+                Ui.DoubleClick(main.LineIN6)
+                Assert.True(naming.Visible)
+                naming.Button5.PerformClick()
+                naming.NameText.Text = "Blu-ray"
+                naming.OKButton29.PerformClick()
+                Assert.Equal("Blu-ray", main.LineIN6.Text)
+                Assert.Equal(5, main.InImageX(5))
+                Assert.True(main.Enabled)
+                Ui.DoubleClick(main.LineOut2)
+                naming.NameText.Text = "Projector"
+                naming.CancelButton30.PerformClick()
+                Assert.Equal("", main.LineOut2.Text)
+            End Sub)
+    End Sub
 End Class

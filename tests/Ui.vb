@@ -100,6 +100,41 @@ Friend Module Ui
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A double-click, which raises Click first as the mouse does.</summary>
+    Friend Sub DoubleClick(ByVal target As Control)
+        Click(target)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Answers the next file dialog with this file name, as a user typing it and
+    ''' pressing its Save or Open button.</summary>
+    Friend Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String)
+        dialog.FileName = fileName
+        Dim timer As New Windows.Forms.Timer With {.Interval = 300}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    For Each button In Descendants(open).OfType(Of Button)()
+                        If button.Text.Contains("Save") OrElse button.Text.Contains("Open") Then
+                            timer.Stop()
+                            button.PerformClick()
+                            Exit Sub
+                        End If
+                    Next
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Private Iterator Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each inner In Descendants(child)
+                Yield inner
+            Next
+        Next
+    End Function
+
     ''' <summary>Lets queued messages run until the condition holds, for 3 s at most.</summary>
     Friend Sub PumpUntil(ByVal condition As Func(Of Boolean))
         Dim start As Integer = Environment.TickCount
