@@ -340,6 +340,13 @@ Partial Public Class Panel_LCM
     Private Sub Pic5688LCM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pic5688LCM.Click
     End Sub
 
+    ''' <summary>
+    ''' Records where the picture was grabbed, relative to the form's corner, for the drag below.
+    ''' </summary>
+    Private Sub Pic5688LCM_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5688LCM.MouseDown
+        mouse_offset = New Point(MousePosition.X - Left, MousePosition.Y - Top)
+    End Sub
+
     Private Sub Pic5688LCM_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic5688LCM.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Or e.Button = Windows.Forms.MouseButtons.Right Then
             ' The position is taken in screen coordinates and shifted by mouse_offset, so the

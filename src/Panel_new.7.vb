@@ -584,6 +584,13 @@ Partial Public Class Panel_new
     Private Sub Pic5688_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Pic5688.Click
     End Sub
 
+    ''' <summary>
+    ''' Records where the picture was grabbed, relative to the form's corner, for the drag below.
+    ''' </summary>
+    Private Sub Pic5688_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Pic5688.MouseDown
+        mouse_offset = New Point(MousePosition.X - Left, MousePosition.Y - Top)
+    End Sub
+
     Private Sub Pic5688_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Pic5688.MouseMove
         If e.Button = MouseButtons.Left Or e.Button = MouseButtons.Right Then
             ' sender is late-bound, so FindForm is resolved at run time. Subtracting mouse_offset

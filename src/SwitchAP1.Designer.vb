@@ -489,28 +489,24 @@ Partial Class SwitchAP1
         Me.KeyAsPanelToolStripMenuItem.Name = "KeyAsPanelToolStripMenuItem"
         Me.KeyAsPanelToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.KeyAsPanelToolStripMenuItem.Text = "Key as SBPanel"
-        Me.KeyAsPanelToolStripMenuItem.Visible = False
         '
         'KeyAs3877ToolStripMenuItem
         '
         Me.KeyAs3877ToolStripMenuItem.Name = "KeyAs3877ToolStripMenuItem"
         Me.KeyAs3877ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.KeyAs3877ToolStripMenuItem.Text = "Key as SB3877"
-        Me.KeyAs3877ToolStripMenuItem.Visible = False
         '
         'KeyAs16x16ToolStripMenuItem
         '
         Me.KeyAs16x16ToolStripMenuItem.Name = "KeyAs16x16ToolStripMenuItem"
         Me.KeyAs16x16ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.KeyAs16x16ToolStripMenuItem.Text = "Key as 16x16"
-        Me.KeyAs16x16ToolStripMenuItem.Visible = False
         '
         'KeyAs8804ToolStripMenuItem
         '
         Me.KeyAs8804ToolStripMenuItem.Name = "KeyAs8804ToolStripMenuItem"
         Me.KeyAs8804ToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.KeyAs8804ToolStripMenuItem.Text = "Key as 8807"
-        Me.KeyAs8804ToolStripMenuItem.Visible = False
         '
         'AboutMenu
         '
