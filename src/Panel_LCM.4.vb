@@ -426,10 +426,9 @@ exiterror:
         For i = 0 To DestnationNumber - 1
             Dim BUmd5B As Object = 0
             If CurrentLEDnumber(i) = "0" Then
-                ' An output that is off is sent with no space before the value. For i = 2 this
-                ' gives "Output030;", while the routed form below gives "Output03 05;" for source
-                ' "5".
-                command = "Output0" & Str(i + 1).Trim() & "0;"
+                ' An output that is off is sent with input 00. For i = 2 this gives
+                ' "Output03 00;", while the routed form below gives "Output03 05;" for source "5".
+                command = "Output0" & Str(i + 1).Trim() & " 00;"
                 If RunByInternet = False Then
                     SwitchAP1.SerialPort1.Write(command)
                 Else

@@ -311,7 +311,7 @@ Partial Public Class Panel_new
             Select Case Set5688EDID_CH
                 Case "01" '12
                     Set_5688_EDID12_EtL_Screen()
-                    Set5688EDID_CH = "0D"
+                    Set5688EDID_CH = "0C"
                     Exit Sub
                 Case "02" '1
                     Set_5688_EDID1_Auto_Screen()

@@ -169,13 +169,13 @@ Partial Public Class Panel_new
         ' The loop waits for DeviceName followed by " 00;" or " 01;" in LL, or for
         ' TimeOutdelaytime milliseconds. DoEvents lets other queued events run between checks.
         Do
-            ' A " 00;" reply sets LOCKon to the opposite of LOCKPress. A " 01;" reply or a timeout
-            ' leaves LOCKon as the click handler set it.
+            ' A " 00;" reply sets LOCKon to match LOCKPress. A " 01;" reply or a timeout leaves
+            ' LOCKon as the click handler set it.
             If ((LL = DeviceName & " 00;")) Then
                 If (LOCKPress = False) Then
-                    LOCKon = True
-                Else
                     LOCKon = False
+                Else
+                    LOCKon = True
                 End If
                 Exit Do
             ElseIf ((LL = DeviceName & " 01;")) Then
@@ -490,16 +490,16 @@ Partial Public Class Panel_new
             text = 0
             If CurrentLEDnumber(i) = "0" Then
                 ' Str adds a leading space for positive numbers, hence Trim. An unrouted output is
-                ' sent without a space before the 0, e.g. "Output30;" for output 3, while source 2
-                ' on output 3 gives "Output3 02;".
-                cmdString = "Output" & (Str(i + 1)).Trim & "0" & ";"
+                ' sent with input 00, e.g. "Output03 00;" for output 3, while source 2 on output 3
+                ' gives "Output03 02;".
+                cmdString = "Output0" & (Str(i + 1)).Trim & " 00" & ";"
                 If RunByInternet = False Then
                     SwitchAP1.SerialPort1.Write(cmdString)
                 Else
                     SwitchAP1.WskClient.SendData(cmdString)
                 End If
             Else
-                cmdString = "Output" & (i + 1) & " 0" & CurrentLEDnumber(i) & ";"
+                cmdString = "Output0" & (i + 1) & " 0" & CurrentLEDnumber(i) & ";"
                 If RunByInternet = False Then
                     SwitchAP1.SerialPort1.Write(cmdString)
                 Else

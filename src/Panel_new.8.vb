@@ -18,7 +18,6 @@ Partial Public Class Panel_new
         LL = ""
         i = 0
         str = "Lock ?;"
-        SwitchAP1.SerialPort1.Write(str)
         If RunByInternet = False Then
             SwitchAP1.SerialPort1.Write("Lock ?;")
         Else

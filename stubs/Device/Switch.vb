@@ -27,6 +27,8 @@ Public Class Switch
     Public Gateway() As Byte = {127, 1, 1, 1}
     Public SerialFlow As Byte = &H2B
     Public SerialBasic As Byte = &H48
+    ''' <summary>Every text command heard, in order: the log a run is read back from.</summary>
+    Public ReadOnly Commands As New List(Of String)
 
     Private tcp As TcpListener
     Private search As UdpClient
@@ -103,6 +105,9 @@ Public Class Switch
                     Dim command As String = pending.Substring(0, length)
                     pending = pending.Substring(length)
                     Dim reply As String = Answer(command)
+                    SyncLock Commands
+                        Commands.Add(command)
+                    End SyncLock
                     Log("<- " & command & "   -> " & reply)
                     Dim bytes() As Byte = latin1.GetBytes(reply)
                     stream.Write(bytes, 0, bytes.Length)
