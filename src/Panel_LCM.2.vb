@@ -481,6 +481,8 @@ ErrorHandle:
     ''' </summary>
     Sub Set_5688LCM_EDID_UP_Screen()
 
+        b5688LCM_UW01.Visible = False
+        b5688LCM_UW02.Visible = False
         b5688LCM_UW03.Visible = True
         b5688LCM_UW03.Image = My.Resources.b5688LCM_E
         b5688LCM_UW04.Visible = True
