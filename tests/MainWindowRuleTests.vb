@@ -4,13 +4,7 @@ Public Class MainWindowRuleTests
     Private Const FourByFour As String = "COMport=1,Matrix=4x4,BaudRate=9600,DataBits=8,Parity=None,StopBits=1,Handshake=None,"
 
     Private Shared Sub WithPoweredWindow(ByVal comset As String, ByVal steps As Action(Of Global.Device.Switch, SwitchAP.SwitchAP1))
-        Dim device As New Global.Device.Switch("SB5688")
-        device.Start()
-        Try
-            Ui.Run(comset, Sub() steps(device, Ui.PoweredWindow()))
-        Finally
-            device.Stop()
-        End Try
+        Ui.WithDevice("SB5688", Sub(device) steps(device, Ui.PoweredWindow()), comset)
     End Sub
 
     <Fact>

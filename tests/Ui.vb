@@ -63,11 +63,11 @@ Friend Module Ui
     End Function
 
     ''' <summary>Runs the steps with the switch's stand-in answering on this machine.</summary>
-    Friend Sub WithDevice(ByVal name As String, ByVal steps As Action(Of Global.Device.Switch))
+    Friend Sub WithDevice(ByVal name As String, ByVal steps As Action(Of Global.Device.Switch), Optional ByVal comset As String = Settings)
         Dim device As New Global.Device.Switch(name)
         device.Start()
         Try
-            Run(Settings, Sub() steps(device))
+            Run(comset, Sub() steps(device))
         Finally
             device.Stop()
         End Try
