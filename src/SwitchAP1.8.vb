@@ -158,7 +158,6 @@ PortERR:
                 outr1(0) = 0
                 i1o1.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 ' Any other input replaces the previous one on this output, since outr1 holds one
                 ' input per output. CrosspointOutSet1 is then called for output 1.
@@ -187,7 +186,6 @@ PortERR:
                 outr1(0) = 0
                 i2o1.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(0) = 2
                 CrosspointOutSet1()
@@ -210,7 +208,6 @@ PortERR:
             outr1(0) = 0
             Me.i3o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 3
             CrosspointOutSet1()
@@ -229,7 +226,6 @@ PortERR:
             outr1(0) = 0
             Me.i4o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 4
             CrosspointOutSet1()
@@ -248,7 +244,6 @@ PortERR:
             outr1(0) = 0
             Me.i5o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 5
             CrosspointOutSet1()
@@ -267,7 +262,6 @@ PortERR:
             outr1(0) = 0
             Me.i6o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 6
             CrosspointOutSet1()
@@ -286,7 +280,6 @@ PortERR:
             outr1(0) = 0
             Me.i7o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 7
             CrosspointOutSet1()
@@ -309,7 +302,6 @@ PortERR:
             outr1(0) = 0
             Me.i8o1.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(0) = 8
             CrosspointOutSet1()
@@ -335,7 +327,6 @@ PortERR:
                 outr1(1) = 0
                 Me.i1o2.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(1) = 1
                 CrosspointOutSet2()
@@ -358,7 +349,6 @@ PortERR:
                 outr1(1) = 0
                 Me.i2o2.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(1) = 2
                 CrosspointOutSet2()
@@ -381,7 +371,6 @@ PortERR:
             outr1(1) = 0
             Me.i3o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 3
             CrosspointOutSet2()
@@ -400,7 +389,6 @@ PortERR:
             outr1(1) = 0
             Me.i4o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 4
             CrosspointOutSet2()
@@ -419,7 +407,6 @@ PortERR:
             outr1(1) = 0
             Me.i5o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 5
             CrosspointOutSet2()
@@ -438,7 +425,6 @@ PortERR:
             outr1(1) = 0
             Me.i6o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 6
             CrosspointOutSet2()
@@ -457,7 +443,6 @@ PortERR:
             outr1(1) = 0
             Me.i7o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 7
             CrosspointOutSet2()
@@ -476,7 +461,6 @@ PortERR:
             outr1(1) = 0
             Me.i8o2.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(1) = 8
             CrosspointOutSet2()
@@ -502,7 +486,6 @@ PortERR:
                 outr1(2) = 0
                 Me.i1o3.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(2) = 1
                 CrosspointOutSet3()
@@ -525,7 +508,6 @@ PortERR:
                 outr1(2) = 0
                 Me.i2o3.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(2) = 2
                 CrosspointOutSet3()
@@ -548,7 +530,6 @@ PortERR:
             outr1(2) = 0
             Me.i3o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 3
             CrosspointOutSet3()
@@ -567,7 +548,6 @@ PortERR:
             outr1(2) = 0
             Me.i4o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 4
             CrosspointOutSet3()
@@ -586,7 +566,6 @@ PortERR:
             outr1(2) = 0
             Me.i5o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 5
             CrosspointOutSet3()
@@ -605,7 +584,6 @@ PortERR:
             outr1(2) = 0
             Me.i6o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 6
             CrosspointOutSet3()
@@ -624,7 +602,6 @@ PortERR:
             outr1(2) = 0
             Me.i7o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 7
             CrosspointOutSet3()
@@ -643,7 +620,6 @@ PortERR:
             outr1(2) = 0
             Me.i8o3.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(2) = 8
             CrosspointOutSet3()
@@ -669,7 +645,6 @@ PortERR:
                 outr1(3) = 0
                 Me.i1o4.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(3) = 1
                 CrosspointOutSet4()
@@ -692,7 +667,6 @@ PortERR:
                 outr1(3) = 0
                 Me.i2o4.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(3) = 2
                 CrosspointOutSet4()
@@ -715,7 +689,6 @@ PortERR:
             outr1(3) = 0
             Me.i3o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 3
             CrosspointOutSet4()
@@ -734,7 +707,6 @@ PortERR:
             outr1(3) = 0
             Me.i4o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 4
             CrosspointOutSet4()
@@ -753,7 +725,6 @@ PortERR:
             outr1(3) = 0
             Me.i5o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 5
             CrosspointOutSet4()
@@ -772,7 +743,6 @@ PortERR:
             outr1(3) = 0
             Me.i6o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 6
             CrosspointOutSet4()
@@ -791,7 +761,6 @@ PortERR:
             outr1(3) = 0
             Me.i7o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 7
             CrosspointOutSet4()
@@ -810,7 +779,6 @@ PortERR:
             outr1(3) = 0
             Me.i8o4.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(3) = 8
             CrosspointOutSet4()
@@ -835,7 +803,6 @@ PortERR:
                 outr1(4) = 0
                 Me.i1o5.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(4) = 1
                 CrosspointOutSet5()
@@ -858,7 +825,6 @@ PortERR:
                 outr1(4) = 0
                 Me.i2o5.Image = My.Resources.z324
                 KBC.Refresh()
-                RunCommand = False
             Else
                 outr1(4) = 2
                 CrosspointOutSet5()
@@ -881,7 +847,6 @@ PortERR:
             outr1(4) = 0
             Me.i3o5.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(4) = 3
             CrosspointOutSet5()
@@ -900,7 +865,6 @@ PortERR:
             outr1(4) = 0
             Me.i4o5.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(4) = 4
             CrosspointOutSet5()
@@ -919,7 +883,6 @@ PortERR:
             outr1(4) = 0
             Me.i5o5.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(4) = 5
             CrosspointOutSet5()
@@ -938,7 +901,6 @@ PortERR:
             outr1(4) = 0
             Me.i6o5.Image = My.Resources.z324
             KBC.Refresh()
-            RunCommand = False
         Else
             outr1(4) = 6
             CrosspointOutSet5()
