@@ -427,6 +427,7 @@ Partial Public Class SwitchAP1
                     Loop
 
                     Locki = "ON"
+                    LOCKon = True
                     LockButton.BackgroundImage = My.Resources.LOCK_ON
 
                 ElseIf Locki = "ON" Then
@@ -453,6 +454,7 @@ Partial Public Class SwitchAP1
                     Loop
 
                     Locki = "OFF"
+                    LOCKon = False
                     LockButton.BackgroundImage = My.Resources.LOCK1
                 End If
 

@@ -78,8 +78,16 @@ Public Class MainWindowTests
                 Dim main = Ui.PoweredWindow()
                 main.LockButton.PerformClick()
                 Assert.True(device.Locked)
+                main.KBCMenu.PerformClick()
+                main.i2o7.PerformClick()
+                Assert.Equal(0, device.Routes(6))
+                Assert.Equal(0, main.outr1(6))
+                main.KBLMenu.PerformClick()
                 main.LockButton.PerformClick()
                 Assert.False(device.Locked)
+                main.KBCMenu.PerformClick()
+                main.i2o7.PerformClick()
+                Assert.Equal(2, device.Routes(6))
             End Sub)
     End Sub
 

@@ -1,7 +1,7 @@
 ' Stand-in for the HDMI matrix switch (a device, which is not rebuilt). It keeps the switch's
-' state and answers the program from it, as shared/protocol.md reads the protocol off the
-' program: text commands on TCP 127.0.0.1:5000, the device search on UDP 25122 and the set-up
-' packet on UDP 25124. It prints each command it gets and the reply it gives.
+' state and answers the program from it: text commands on TCP 127.0.0.1:5000, the device
+' search on UDP 25122 and the set-up packet on UDP 25124. It prints each command it gets and the
+' reply it gives.
 ' Start: mono Device.exe [model name], SB5688 when none is given.
 Imports System.Net
 Imports System.Net.Sockets
