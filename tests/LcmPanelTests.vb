@@ -12,6 +12,9 @@ Public Class LcmPanelTests
                 main.KeyAs3877ToolStripMenuItem.PerformClick()
                 Dim panel = SwitchAP.My.MyProject.Forms.Panel_LCM
                 Assert.True(panel.Visible)
+                Ui.AssertInside(panel, panel.b5688LCM_btnD1, panel.b5688LCM_btnD8, panel.b5688LCM_btnS1, panel.b5688LCM_btnS8, panel.b5688LCM_btnALL,
+                                panel.b5688LCM_btnOFF, panel.b5688LCM_btnPREV, panel.b5688LCM_btnPLAY, panel.b5688LCM_btnSAVE, panel.b5688LCM_btnLOCK,
+                                panel.b5688LCM_btnEDID, panel.PicStatus_5688, panel.PowerButtonLCM5688, panel.cmdBackPic_5688)
                 Ui.Click(panel.b5688LCM_btnD3)
                 Ui.Click(panel.b5688LCM_btnS2)
                 Assert.Equal(2, device.Routes(2))

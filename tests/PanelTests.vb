@@ -12,6 +12,9 @@ Public Class PanelTests
                 Dim panel = SwitchAP.My.MyProject.Forms.Panel_new
                 Assert.True(panel.Visible)
                 Assert.False(main.Visible)
+                Ui.AssertInside(panel, panel.b5688_btnD1, panel.b5688_btnD8, panel.b5688_btnS1, panel.b5688_btnS8, panel.b5688_btnALL, panel.b5688_btnOFF,
+                                panel.b5688_btnPREV, panel.b5688_btnPLAY, panel.b5688_btnSAVE, panel.b5688_btnCLOCK, panel.b5688_btnEDID,
+                                panel.PicStatus_5688, panel.PowerButton5688, panel.cmdBackPic_5688)
                 Ui.Click(panel.b5688_btnD3)
                 Ui.Click(panel.b5688_btnS2)
                 Assert.Equal(2, device.Routes(2))

@@ -106,6 +106,15 @@ Friend Module Ui
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Asserts that each control lies wholly inside the window's client area, where
+    ''' the pointer can reach it.</summary>
+    Friend Sub AssertInside(ByVal window As Form, ByVal ParamArray targets As Control())
+        For Each target In targets
+            Dim bounds As Rectangle = window.RectangleToClient(target.Parent.RectangleToScreen(target.Bounds))
+            Assert.True(window.ClientRectangle.Contains(bounds), target.Name & " lies outside the window")
+        Next
+    End Sub
+
     ''' <summary>Answers the next file dialog with this file name, as a user typing it and
     ''' pressing its Save or Open button.</summary>
     Friend Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String)
