@@ -171,7 +171,7 @@ Public Class COMset
             Case 1
                 COMsetR2(3) = 1
             Case 1.5
-                COMsetR2(3) = 1
+                COMsetR2(3) = 3
             Case 2
                 COMsetR2(3) = 2
         End Select

@@ -26,9 +26,11 @@ Public Class SettingsTests
                 main.COMSetMenu.PerformClick()
                 serial.BaudRateBox.Text = "19200"
                 serial.ParityBox.Text = "Odd"
+                serial.StopBitsBox.Text = "1.5"
                 serial.OK_Button.PerformClick()
                 Assert.Equal(19200, main.SerialPort1.BaudRate)
                 Assert.Equal(IO.Ports.Parity.Odd, main.SerialPort1.Parity)
+                Assert.Equal(IO.Ports.StopBits.OnePointFive, main.SerialPort1.StopBits)
                 Assert.True(main.Enabled)
                 main.COMSetMenu.PerformClick()
                 serial.BaudRateBox.Text = "4800"
