@@ -9,7 +9,7 @@ Public Class EditSwitch
     ''' </summary>
     Public inBYoutXY(2) As Integer
     ''' <summary>
-    ''' Pair saved by CancelR before each change, which Cancel copies back.
+    ''' Pair saved by CancelR when the dialog is shown, which Cancel copies back.
     ''' </summary>
     Public inBYoutXY1(2) As Integer
     Dim inBYoutR As Integer
@@ -19,12 +19,15 @@ Public Class EditSwitch
     ''' Cancel restores the button.
     ''' </summary>
     Private true2X4 As Boolean
+    Private true2X41 As Boolean
+    Private cancelSaved As Boolean
 
     Private Sub CancelB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelB.Click
         ' The pair is restored before setting Checked because checking a button that is already
         ' checked raises no CheckedChanged, so no handler would rewrite the pair.
         inBYoutXY(0) = inBYoutXY1(0)
         inBYoutXY(1) = inBYoutXY1(1)
+        true2X4 = true2X41
         Select Case inBYoutXY(0)
             Case 2
                 Select Case inBYoutXY(1)
@@ -135,17 +138,24 @@ Public Class EditSwitch
     End Sub
 
     ''' <summary>
-    ''' Copies the current pair into the Cancel copy; every handler below calls it before writing
-    ''' new values.
+    ''' Copies the current pair and the 2:1:4 flag into the Cancel copy once per showing of the
+    ''' dialog; every handler below calls it before writing new values.
     ''' </summary>
     Private Sub CancelR()
+        If cancelSaved Then Return
         inBYoutXY1(0) = inBYoutXY(0)
         inBYoutXY1(1) = inBYoutXY(1)
+        true2X41 = true2X4
+        cancelSaved = Me.Visible
+    End Sub
+    Private Sub EditSwitch_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        cancelSaved = False
+        If Me.Visible Then CancelR()
     End Sub
     ''' <summary>
     ''' CheckedChanged is raised both when a button becomes checked and when it becomes unchecked,
     ''' so these handlers run on both buttons of a click and on every Checked set made by Cancel.
-    ''' The saved pair is whatever was current just before the last handler ran.
+    ''' The saved pair is the one current when the dialog was shown.
     ''' </summary>
     Private Sub By2x2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles By2x2.CheckedChanged
         CancelR()
@@ -527,6 +537,8 @@ Public Class EditSwitch
             Display_Type = "4x8"
         ElseIf By6x4.Checked = True Then
             Display_Type = "6x4"
+        ElseIf By6x6.Checked = True Then
+            Display_Type = "6x6"
         ElseIf By8x1.Checked = True Then
             Display_Type = "8x1"
         ElseIf By8x2.Checked = True Then

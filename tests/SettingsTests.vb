@@ -60,9 +60,17 @@ Public Class SettingsTests
                 Assert.False(main.i1o3.Visible)
                 main.EditSwitchMenu.PerformClick()
                 size.By8x8.Checked = True
+                size.By2x2.Checked = True
                 size.CancelB.PerformClick()
                 Assert.True(size.By4x2.Checked)
                 Assert.Equal({4, 2, 0}, size.inBYoutXY)
+                main.EditSwitchMenu.PerformClick()
+                size.By2x4.Checked = True
+                size.OKButton.PerformClick()
+                main.EditSwitchMenu.PerformClick()
+                size.By2x40.Checked = True
+                size.CancelB.PerformClick()
+                Assert.True(size.By2x4.Checked)
             End Sub)
     End Sub
 
