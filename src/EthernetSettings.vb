@@ -320,13 +320,17 @@ Public Class EthernetSettings
 
         IPAddress = txtStatiAddress.Text
         IPBit = (IPAddress).Split(New Char() {"."c})
+        If Not OctetsInRange(IPBit) Then
+            MsgBox("Please key right Static IP Address")
+            Exit Sub
+        End If
         Buffers(38) = Val(IPBit(0))
         Buffers(39) = Val(IPBit(1))
         Buffers(40) = Val(IPBit(2))
         Buffers(41) = Val(IPBit(3))
 
-        ' Val gives 0 for blank or non-numeric text. Only the second octet is checked here.
-        If Buffers(39) = 0 Then
+        ' Val gives 0 for blank or non-numeric text. Only the first octet is checked here.
+        If Buffers(38) = 0 Then
             MsgBox("Please key right Static IP Address")
             Exit Sub
         End If
@@ -346,12 +350,16 @@ Public Class EthernetSettings
 
         IPAddress = txtStatic_Sub_Mask.Text
         IPBit = (IPAddress).Split(New Char() {"."c})
+        If Not OctetsInRange(IPBit) Then
+            MsgBox("Please key right Subnet Mask")
+            Exit Sub
+        End If
         Buffers(54) = Val(IPBit(0))
         Buffers(55) = Val(IPBit(1))
         Buffers(56) = Val(IPBit(2))
         Buffers(57) = Val(IPBit(3))
 
-        If Buffers(55) = 0 Then
+        If Buffers(54) = 0 Then
             MsgBox("Please key right Subnet Mask")
             Exit Sub
         End If
@@ -359,12 +367,16 @@ Public Class EthernetSettings
 
         IPAddress = txtGateway.Text
         IPBit = (IPAddress).Split(New Char() {"."c})
+        If Not OctetsInRange(IPBit) Then
+            MsgBox("Please key right Default Gateway")
+            Exit Sub
+        End If
         Buffers(58) = Val(IPBit(0))
         Buffers(59) = Val(IPBit(1))
         Buffers(60) = Val(IPBit(2))
         Buffers(61) = Val(IPBit(3))
 
-        If Buffers(59) = 0 Then
+        If Buffers(58) = 0 Then
             MsgBox("Please key right Default Gateway")
             Exit Sub
         End If
@@ -463,6 +475,16 @@ Public Class EthernetSettings
         clst_IPList.Items.Clear()
 
     End Sub
+
+    Private Function OctetsInRange(ByVal IPBit() As String) As Boolean
+        Dim i As Integer
+        For i = 0 To Math.Min(3, UBound(IPBit))
+            If Val(IPBit(i)) < 0 OrElse Val(IPBit(i)) > 255 Then
+                Return False
+            End If
+        Next
+        Return True
+    End Function
 
     Private Sub txtPassWord_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
 

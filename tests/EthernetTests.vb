@@ -39,6 +39,14 @@ Public Class EthernetTests
                 Assert.Equal("127.2.3.1", ethernet.txtGateway.Text)
                 Assert.Equal("19200", ethernet.BaudRateBox.Text)
                 Assert.Equal("Enable", ethernet.DHCP_Server.Text)
+                ethernet.txtStatiAddress.Text = "127.0.0.5"
+                ethernet.txtStatic_Sub_Mask.Text = "255.0.0.0"
+                ethernet.txtGateway.Text = "127.0.0.1"
+                ethernet.txtSubmit_set.PerformClick()
+                Ui.PumpUntil(Function() device.StaticIP(1) = 0)
+                Assert.Equal(New Byte() {127, 0, 0, 5}, device.StaticIP)
+                Assert.Equal(New Byte() {255, 0, 0, 0}, device.Mask)
+                Assert.Equal(New Byte() {127, 0, 0, 1}, device.Gateway)
                 ethernet.Close()
             End Sub)
     End Sub
