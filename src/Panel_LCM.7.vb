@@ -162,7 +162,7 @@ Partial Public Class Panel_LCM
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" And
                     CurrentLEDnumber(4) = "0" And CurrentLEDnumber(5) = "0" And CurrentLEDnumber(6) = "0" And CurrentLEDnumber(7) = "0" Then
                     Turn_Off_Output_Channels_5688()
-                ElseIf CurrentLEDnumber(0) And CurrentLEDnumber(1) And CurrentLEDnumber(2) And CurrentLEDnumber(3) And CurrentLEDnumber(4) And CurrentLEDnumber(5) And CurrentLEDnumber(6) And CurrentLEDnumber(7) Then
+                ElseIf CurrentLEDnumber(0) = CurrentLEDnumber(1) And CurrentLEDnumber(1) = CurrentLEDnumber(2) And CurrentLEDnumber(2) = CurrentLEDnumber(3) And CurrentLEDnumber(3) = CurrentLEDnumber(4) And CurrentLEDnumber(4) = CurrentLEDnumber(5) And CurrentLEDnumber(5) = CurrentLEDnumber(6) And CurrentLEDnumber(6) = CurrentLEDnumber(7) Then
                     Destnation_ALL_out()
                 Else
                     Play_out_5688()
@@ -170,7 +170,7 @@ Partial Public Class Panel_LCM
             ElseIf DestnationNumber = 4 Then
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" Then
                     Turn_Off_Output_Channels_5688()
-                ElseIf CurrentLEDnumber(0) And CurrentLEDnumber(1) And CurrentLEDnumber(2) And CurrentLEDnumber(3) Then
+                ElseIf CurrentLEDnumber(0) = CurrentLEDnumber(1) And CurrentLEDnumber(1) = CurrentLEDnumber(2) And CurrentLEDnumber(2) = CurrentLEDnumber(3) Then
                     Destnation_ALL_out()
                 Else
                     Play_out_5688()
@@ -197,6 +197,7 @@ Partial Public Class Panel_LCM
                 End If
             ElseIf DestnationNumber = 4 Then
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" Then
+                    Turn_Off_Output_Channels_5688()
                 Else
                     Play_out_5688()
                 End If

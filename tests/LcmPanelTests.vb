@@ -90,6 +90,21 @@ Public Class LcmPanelTests
     End Sub
 
     <Fact>
+    Public Sub PlayAfterAllWithMixedSourcesSendsEachOutput()
+        Ui.WithDevice("SB5688",
+            Sub(device)
+                For i = 0 To 7
+                    device.Routes(i) = 2 + i Mod 2
+                Next
+                Ui.PoweredWindow().KeyAs3877ToolStripMenuItem.PerformClick()
+                Dim panel = SwitchAP.My.MyProject.Forms.Panel_LCM
+                Ui.Click(panel.b5688LCM_btnALL)
+                Ui.Click(panel.b5688LCM_btnPLAY)
+                Assert.Equal({2, 3, 2, 3, 2, 3, 2, 3}, device.Routes)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LearningWithNoSourceChosenSendsNothing()
         WithPanel(
             Sub(device, panel)
