@@ -107,6 +107,7 @@ Partial Public Class Panel_new
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
+                Runningcommand = False
                 Exit Sub
             End If
             ' Elapsed milliseconds since the send. With TimeOutdelaytime = 3000, each attempt
@@ -138,6 +139,7 @@ Partial Public Class Panel_new
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
+                Runningcommand = False
                 Exit Sub
             End If
             If Environment.TickCount - StartTime >= TimeOutdelaytime Then
@@ -168,11 +170,14 @@ Partial Public Class Panel_new
                     MachineType = DeviceName
                     LL = ""
                     Check_Link = True
+                    Runningcommand = False
                     Exit Sub
                 End If
                 If Environment.TickCount - StartTime >= TimeOutdelaytime Then
                     LL = ""
                     Check_Link = False
+                    Runningcommand = False
+                    COMPortOFF()
                     Exit Sub
                 End If
                 Application.DoEvents()
