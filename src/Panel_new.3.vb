@@ -383,6 +383,7 @@ cexit:
                     BeforeALL_CurrentLEDnumber(ii) = CurrentLEDnumber(ii)
                 Next
                 Pic5688.Refresh()
+                Exit Do
 
             End If
             If Environment.TickCount - tStartTime >= TimeOutdelaytime Then
