@@ -29,11 +29,11 @@ Partial Public Class Panel_new
                     And CurrentLEDnumber(4) = "0" And CurrentLEDnumber(5) = "0" And CurrentLEDnumber(6) = "0" And CurrentLEDnumber(7) = "0" Then
 
                     Turn_Off_Output_Channels_5688()
-                ElseIf (CLng(CurrentLEDnumber(0)) And CLng(CurrentLEDnumber(1)) _
-                And CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(3)) And CLng(CurrentLEDnumber(4)) And CLng(CurrentLEDnumber(5)) _
-                And CLng(CurrentLEDnumber(6)) And CLng(CurrentLEDnumber(7))) Then
-                    ' This branch is taken when the bitwise And of all eight source numbers is
-                    ' nonzero. For example, all set to 2 gives 2, while sources 1 and 2 give 0 and
+                ElseIf (CLng(CurrentLEDnumber(0)) = CLng(CurrentLEDnumber(1)) _
+                And CLng(CurrentLEDnumber(1)) = CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(2)) = CLng(CurrentLEDnumber(3)) And CLng(CurrentLEDnumber(3)) = CLng(CurrentLEDnumber(4)) And CLng(CurrentLEDnumber(4)) = CLng(CurrentLEDnumber(5)) _
+                And CLng(CurrentLEDnumber(5)) = CLng(CurrentLEDnumber(6)) And CLng(CurrentLEDnumber(6)) = CLng(CurrentLEDnumber(7))) Then
+                    ' This branch is taken when all eight source numbers are equal. For example,
+                    ' all set to 2 use OutputAll, while sources 1 and 2 differ and
                     ' fall through to per-output routing.
                     Destnation_ALL_out()
                 Else
@@ -42,10 +42,10 @@ Partial Public Class Panel_new
             ElseIf DestnationNumber = 4 Then
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" Then
                     Turn_Off_Output_Channels_5688()
-                ElseIf (CLng(CurrentLEDnumber(0)) And CLng(CurrentLEDnumber(1)) _
-                And CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(3))) Then
-                    ' The same rule applies to four outputs. Sources 3, 3, 3, 3 give 3 and use
-                    ' OutputAll, while 1, 2, 1, 2 give 0 and are routed one by one.
+                ElseIf (CLng(CurrentLEDnumber(0)) = CLng(CurrentLEDnumber(1)) _
+                And CLng(CurrentLEDnumber(1)) = CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(2)) = CLng(CurrentLEDnumber(3))) Then
+                    ' The same rule applies to four outputs. Sources 3, 3, 3, 3 are equal and use
+                    ' OutputAll, while 1, 2, 1, 2 differ and are routed one by one.
                     Destnation_ALL_out()
                 Else
                     Play_out_5688()
@@ -68,6 +68,7 @@ Partial Public Class Panel_new
                 End If
             ElseIf DestnationNumber = 4 Then
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" Then
+                    Turn_Off_Output_Channels_5688()
                 Else
                     Play_out_5688()
                 End If

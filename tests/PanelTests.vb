@@ -88,6 +88,21 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub PlayAfterAllWithMixedSourcesSendsEachOutput()
+        Ui.WithDevice("SB5688",
+            Sub(device)
+                For i = 0 To 7
+                    device.Routes(i) = 2 + i Mod 2
+                Next
+                Ui.PoweredWindow().KeyAsPanelToolStripMenuItem.PerformClick()
+                Dim panel = SwitchAP.My.MyProject.Forms.Panel_new
+                Ui.Click(panel.b5688_btnALL)
+                Ui.Click(panel.b5688_btnPLAY)
+                Assert.Equal({2, 3, 2, 3, 2, 3, 2, 3}, device.Routes)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EdidProfileStepsWrapAround()
         WithPanel(
             Sub(device, panel)
