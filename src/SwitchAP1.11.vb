@@ -304,12 +304,12 @@ Partial Public Class SwitchAP1
                 e.Graphics.DrawImage(My.Resources.in3, 0, 157)
                 e.Graphics.DrawImage(My.Resources.in4, 0, 224)
             End If
-            ' 6x4, 8x4 and 8x8 add inputs 5 and 6; only 8x4 and 8x8 go on to 7 and 8.
-            If My.Forms.EditSwitch.By6x4.Checked = True Or My.Forms.EditSwitch.By8x8.Checked = True Or My.Forms.EditSwitch.By8x4.Checked = True Then
+            ' 6x4 and the eight-input sizes add inputs 5 and 6; only the eight-input sizes go on to 7 and 8.
+            If My.Forms.EditSwitch.By6x4.Checked = True Or My.Forms.EditSwitch.By8x8.Checked = True Or My.Forms.EditSwitch.By8x4.Checked = True Or My.Forms.EditSwitch.By8x1.Checked = True Or My.Forms.EditSwitch.By8x2.Checked = True Then
                 e.Graphics.DrawImage(My.Resources.in5, 0, 291)
                 e.Graphics.DrawImage(My.Resources.in6, 0, 358)
             End If
-            If My.Forms.EditSwitch.By8x8.Checked = True Or My.Forms.EditSwitch.By8x4.Checked = True Then
+            If My.Forms.EditSwitch.By8x8.Checked = True Or My.Forms.EditSwitch.By8x4.Checked = True Or My.Forms.EditSwitch.By8x1.Checked = True Or My.Forms.EditSwitch.By8x2.Checked = True Then
                 e.Graphics.DrawImage(My.Resources.in7, 0, 425)
                 e.Graphics.DrawImage(My.Resources.in8, 0, 492)
             End If
