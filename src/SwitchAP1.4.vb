@@ -575,9 +575,10 @@ L0:
 
             OffButton.BackgroundImage = My.Resources.OFF_ON
 
-            ' Entering OFF copies the current routing into outr2 and leaves prevtemp as it was.
+            ' Entering OFF copies the current routing into outr2 and prevtemp.
             For i = 0 To 7
                 outr2(i) = outr1(i)
+                prevtemp(i) = outr1(i)
             Next i
 
 
@@ -586,7 +587,7 @@ L0:
             OFFon = False
             OffButton.BackgroundImage = My.Resources.OFF1
 
-            ' Leaving OFF restores from prevtemp, which was last written when ALL or PREV started.
+            ' Leaving OFF restores from prevtemp, which was written when OFF started.
             For i = 0 To 7
                 outr1(i) = prevtemp(i)
                 outr2(i) = prevtemp(i)

@@ -116,6 +116,12 @@ Public Class MainWindowTests
                 Ui.Click(main.LineOut2)
                 main.MultiSWButton.PerformClick()
                 Assert.Equal({3, 0, 3, 3, 3, 3, 3, 3}, device.Routes)
+                Ui.Click(main.LineOut2)
+                Ui.Click(main.LineIN5)
+                main.MultiSWButton.PerformClick()
+                main.OffButton.PerformClick()
+                main.OffButton.PerformClick()
+                Assert.Equal({3, 5, 3, 3, 3, 3, 3, 3, 0}, main.outr1)
             End Sub)
     End Sub
 
