@@ -13,6 +13,7 @@ Partial Public Class SwitchAP1
         On Error GoTo L1
 
         Call COMPortON()
+        LL = ""
 
         If Poweri = "OFF" Then
             Power_Onoff = "Power 01" & ";"
@@ -66,6 +67,8 @@ Loop_Power_OFF:
                 GoTo Loop_Power_OFF
             Else
                 PowerButton.BackgroundImage = My.Resources.POWER_OFF
+                PowerStaus = "OFF"
+                Poweri = "OFF"
             End If
         End If
         Call COMPortOFF()
@@ -213,7 +216,7 @@ L0:
                 If DestnationNumber = 8 Then
                     If outr2(0) = 0 And outr2(1) = 0 And outr2(2) = 0 And outr2(3) = 0 And outr2(4) = 0 And outr2(5) = 0 And outr2(6) = 0 And outr2(7) = 0 Then
                         Call Turn_Off_Output_Channels()
-                    ElseIf outr2(0) And outr2(1) And outr2(2) And outr2(3) And outr2(4) And outr2(5) And outr2(6) And outr2(7) Then
+                    ElseIf outr2(0) = outr2(1) And outr2(1) = outr2(2) And outr2(2) = outr2(3) And outr2(3) = outr2(4) And outr2(4) = outr2(5) And outr2(5) = outr2(6) And outr2(6) = outr2(7) Then
                         Call Destnation_ALL_out()
                     Else
                         Call Play_out()
@@ -221,7 +224,7 @@ L0:
                 ElseIf DestnationNumber = 4 Then
                     If outr2(0) = "0" And outr2(1) = "0" And outr2(2) = "0" And outr2(3) = "0" Then
                         Call Turn_Off_Output_Channels()
-                    ElseIf outr2(0) And outr2(1) And outr2(2) And outr2(3) Then
+                    ElseIf outr2(0) = outr2(1) And outr2(1) = outr2(2) And outr2(2) = outr2(3) Then
                         Call Destnation_ALL_out()
                     Else
                         Call Play_out()
@@ -504,9 +507,11 @@ L0:
                     For j = 0 To 7
                         COut(i, j).Image = My.Resources.z324
                     Next j
-                    ' outr1 holds 1-based input numbers. An output set to 0 gives column -1, which
-                    ' raises an error and jumps to L0.
-                    COut(i, (outr1(i) - 1)).Image = My.Resources.z323
+                    ' outr1 holds 1-based input numbers. An output set to 0 has no crosspoint to
+                    ' mark.
+                    If outr1(i) > 0 Then
+                        COut(i, (outr1(i) - 1)).Image = My.Resources.z323
+                    End If
                 Next i
                 Exit Do
             Else
@@ -525,6 +530,7 @@ L0:
         Loop
         LL = ""
         CommandCheck = False
+        Call COMPortOFF()
         Exit Sub
 L0:
         Application.DoEvents()
