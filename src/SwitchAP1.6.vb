@@ -280,6 +280,7 @@ Partial Public Class SwitchAP1
         End
     End Sub
     Public Sub LineRed()
+        If g IsNot Nothing Then g.Dispose()
         g = PictureBox3.CreateGraphics
         For i = 0 To 7
             If outr2(i) > 0 Then
@@ -291,6 +292,7 @@ Partial Public Class SwitchAP1
         Next i
     End Sub
     Public Sub LineBlue()
+        If g IsNot Nothing Then g.Dispose()
         g = PictureBox3.CreateGraphics
         For i = 0 To 7
             If outr1(i) > 0 Then
