@@ -92,6 +92,7 @@ PortERR:
                 ' The line runs from the input's y position at x 0 to the output's y position at x
                 ' 210. LineInY is indexed by input minus 1 and LineOutY by output minus 1.
                 g.DrawLine(Penblue, 0, LineInY(outr1(LineOutDel - 1) - 1), 210, LineOutY(LineOutDel - 1))
+                g.Dispose()
                 ' Resets every cell in this output's row to the unselected image before marking
                 ' the confirmed input, so only one input per output is shown.
                 For j = 0 To 7
