@@ -937,6 +937,8 @@ vboxerr:
     ''' While the writes run, this form responds only through the DoEvents calls in the wait loops.
     ''' </summary>
     Private Sub btn_HDBASET_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_HDBASET.Click
+        btn_HDBASET.Enabled = False
+        btn_HDBASET_Cancel.Enabled = False
         If HDBaseT_Press = True Then
             Set_HDBaseT_State()
         ElseIf AUX_Press = True Then
@@ -958,6 +960,8 @@ vboxerr:
         ' The main window is shown and re-enabled before this dialog closes.
         SwitchAP1.Show()
         SwitchAP1.Enabled = True
+        btn_HDBASET.Enabled = True
+        btn_HDBASET_Cancel.Enabled = True
         Me.Close()
     End Sub
     Private Sub Pic5688_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Pic5680.Click
