@@ -103,8 +103,7 @@ Partial Public Class Panel_LCM
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
-                ' Every successful attempt returns here. COMPortOFF and the Runningcommand reset
-                ' below are then skipped, and Runningcommand stays True.
+                Runningcommand = False
                 Exit Sub
             End If
 
@@ -137,6 +136,7 @@ Partial Public Class Panel_LCM
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
+                Runningcommand = False
                 Exit Sub
             End If
 
@@ -167,11 +167,14 @@ Partial Public Class Panel_LCM
                     MachineType = DeviceName
                     LL = ""
                     Check_Link = True
+                    Runningcommand = False
                     Exit Sub
                 End If
                 If (Environment.TickCount - T1) >= TimeOutdelaytime Then
                     LL = ""
                     Check_Link = False
+                    Runningcommand = False
+                    Call COMPortOFF()
                     Exit Sub
                 End If
                 System.Windows.Forms.Application.DoEvents()
@@ -383,9 +386,8 @@ ErrorHandle:
                 Next
 
                 Pic5688LCM.Refresh()
+                Exit Do
             End If
-            ' No Exit Do follows a match. The loop therefore runs for the full TimeOutdelaytime
-            ' and redraws on every pass while LL still holds the reply.
             If (Environment.TickCount - T1) >= TimeOutdelaytime Then
                 Exit Do
             End If
