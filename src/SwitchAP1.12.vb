@@ -872,6 +872,7 @@ Fix:
                 ' outr1 holds a 1-based input number, so it is shifted down for the LineInY index.
                 ' An input of 0 gives index -1, which raises and jumps to Fix.
                 g.DrawLine(Penblue, 0, LineInY(outr1(LineOutDel - 1) - 1), 210, LineOutY(LineOutDel - 1))
+                g.Dispose()
                 For j = 0 To 7
                     COut(LineOutDel - 1, j).Image = My.Resources.Resources.z324
                 Next
