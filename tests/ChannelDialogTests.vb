@@ -1,6 +1,6 @@
 Public Class ChannelDialogTests
     <Fact>
-    Public Sub J16_DialogReadsTogglesWritesAndCancelLeaves()
+    Public Sub DialogReadsTogglesWritesAndCancelLeaves()
         Ui.WithDevice("SB5680",
             Sub(device)
                 device.Channels("HDBaseT")(2) = True

@@ -1,6 +1,6 @@
 Public Class EthernetTests
     <Fact>
-    Public Sub J2_SearchFillsTheBoxesAndConnectSendsOverTcp()
+    Public Sub SearchFillsTheBoxesAndConnectSendsOverTcp()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.MainWindow()
@@ -19,7 +19,7 @@ Public Class EthernetTests
     End Sub
 
     <Fact>
-    Public Sub J3_SubmitSetsTheSwitchAndTheListRefills()
+    Public Sub SubmitSetsTheSwitchAndTheListRefills()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim ethernet = Ui.Connect(Ui.MainWindow())

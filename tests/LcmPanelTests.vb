@@ -1,6 +1,6 @@
 Public Class LcmPanelTests
     <Fact>
-    Public Sub J21_LcmPanelKeysDriveTheSwitchAndItsEdid()
+    Public Sub LcmPanelKeysDriveTheSwitchAndItsEdid()
         Ui.WithDevice("SB5688",
             Sub(device)
                 For i = 0 To 7

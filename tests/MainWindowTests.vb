@@ -1,6 +1,6 @@
 Public Class MainWindowTests
     <Fact>
-    Public Sub J7_InputThenOutputThenPlayRoutes()
+    Public Sub InputThenOutputThenPlayRoutes()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -15,7 +15,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J7_OutputThenInputThenPlaySendsThatOutputOnly()
+    Public Sub OutputThenInputThenPlaySendsThatOutputOnly()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -31,7 +31,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J8_CrosspointRoutesAndClears()
+    Public Sub CrosspointRoutesAndClears()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -48,7 +48,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J9_PowerTogglesTheSwitch()
+    Public Sub PowerTogglesTheSwitch()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -59,7 +59,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J10_StatusReadsTheSwitchsRoutes()
+    Public Sub StatusReadsTheSwitchsRoutes()
         Ui.WithDevice("SB5688",
             Sub(device)
                 device.Routes(0) = 4
@@ -72,7 +72,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J11_LockTogglesTheSwitchLock()
+    Public Sub LockTogglesTheSwitchLock()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -92,7 +92,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J12_AllRoutesOneInputToEveryOutput()
+    Public Sub AllRoutesOneInputToEveryOutput()
         Ui.WithDevice("SB5688",
             Sub(device)
                 Dim main = Ui.PoweredWindow()
@@ -104,7 +104,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J13_OffTurnsOutputsOff()
+    Public Sub OffTurnsOutputsOff()
         Ui.WithDevice("SB5688",
             Sub(device)
                 For i = 0 To 7
@@ -126,7 +126,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J14_PreviewShowsAPresetAndPlayRecallsIt()
+    Public Sub PreviewShowsAPresetAndPlayRecallsIt()
         Ui.WithDevice("SB5688",
             Sub(device)
                 For i = 0 To 7
@@ -142,7 +142,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J15_SaveStoresThePreset()
+    Public Sub SaveStoresThePreset()
         Ui.WithDevice("SB5688",
             Sub(device)
                 device.Routes(1) = 7
@@ -155,7 +155,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub J17_DoubleClickNamesALine()
+    Public Sub DoubleClickNamesALine()
         Ui.Run(Ui.Settings,
             Sub()
                 Dim main = Ui.MainWindow()

@@ -1,6 +1,6 @@
 Public Class PanelTests
     <Fact>
-    Public Sub J20_FrontPanelKeysDriveTheSwitch()
+    Public Sub FrontPanelKeysDriveTheSwitch()
         Ui.WithDevice("SB5688",
             Sub(device)
                 For i = 0 To 7

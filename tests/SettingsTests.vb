@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class SettingsTests
     <Fact>
-    Public Sub J4_ComPortThatCannotOpenLeavesItClosed()
+    Public Sub ComPortThatCannotOpenLeavesItClosed()
         Ui.Run(Ui.Settings,
             Sub()
                 Dim main = Ui.MainWindow()
@@ -18,7 +18,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J5_SerialSettingsApplyCancelRestoreAndKeep()
+    Public Sub SerialSettingsApplyCancelRestoreAndKeep()
         Ui.Run(Ui.Settings,
             Sub()
                 Dim main = Ui.MainWindow()
@@ -46,7 +46,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J6_MatrixSizeShowsItsLinesAndCancelRestores()
+    Public Sub MatrixSizeShowsItsLinesAndCancelRestores()
         Ui.Run(Ui.Settings,
             Sub()
                 Dim main = Ui.MainWindow()
@@ -75,7 +75,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J18_SavedFileLoadsBackAndNewResets()
+    Public Sub SavedFileLoadsBackAndNewResets()
         Dim file As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".mtx")
         Ui.Run(Ui.Settings,
             Sub()
@@ -100,7 +100,7 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub J19_AboutGivesTheMainWindowBack()
+    Public Sub AboutGivesTheMainWindowBack()
         Ui.Run(Ui.Settings,
             Sub()
                 Dim main = Ui.MainWindow()

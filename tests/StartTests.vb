@@ -1,6 +1,6 @@
 Public Class StartTests
     <Fact>
-    Public Sub J1_MainWindowTakesComsetKeys()
+    Public Sub MainWindowTakesComsetKeys()
         Ui.Run("COMport=1,Matrix=4x2,BaudRate=19200,DataBits=8,Parity=None,StopBits=1,Handshake=None,InTextX0=DVD,",
             Sub()
                 Dim main = Ui.MainWindow()

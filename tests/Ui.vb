@@ -73,7 +73,7 @@ Friend Module Ui
         End Try
     End Sub
 
-    ''' <summary>Connects the main window over Ethernet as a user does (J2): Ethernet Setting,
+    ''' <summary>Connects the main window over Ethernet as a user does: Ethernet Setting,
     ''' Search, check the device, Connect.</summary>
     Friend Function Connect(ByVal main As SwitchAP.SwitchAP1) As SwitchAP.EthernetSettings
         main.EthernetSettingToolStripMenuItem.PerformClick()
