@@ -148,11 +148,9 @@ Public Class COMset
         COMsetR2(0) = BaudRateBox.Text
         COMsetR2(1) = DataBitsBox.Text
 
-        Dim strCatalina As String
-        strCatalina = ParityBox.Text
         ' The numbers follow System.IO.Ports.Parity: None=0, Odd=1, Even=2, Mark=3, Space=4.
         ' Unmatched text leaves the previous slot value.
-        Select Case strCatalina
+        Select Case ParityBox.Text
             Case "Even", "even"
                 COMsetR2(2) = 2
             Case "Odd", "odd"
@@ -165,9 +163,8 @@ Public Class COMset
                 COMsetR2(2) = 4
         End Select
 
-        Dim strCatalina1 As String
-        strCatalina1 = StopBitsBox.Text
-        Select Case strCatalina1
+        ' These follow System.IO.Ports.StopBits: One=1, Two=2, OnePointFive=3.
+        Select Case StopBitsBox.Text
             Case 1
                 COMsetR2(3) = 1
             Case 1.5
@@ -176,10 +173,8 @@ Public Class COMset
                 COMsetR2(3) = 2
         End Select
 
-        Dim strCatalina2 As String
-        strCatalina2 = HandshakeBox.Text
         ' These follow System.IO.Ports.Handshake: None=0, XOnXOff=1, RequestToSend=2.
-        Select Case strCatalina2
+        Select Case HandshakeBox.Text
             Case "Xon / Xoff"
                 COMsetR2(4) = 1
             Case "RequestToSend"
