@@ -71,13 +71,13 @@ Partial Public Class Panel_LCM
 
     End Sub
     Sub Panel_Connect()
-        Dim array_LED_RD_sort() As String
-        Dim Dispalyinfo56XX As Boolean
+        Dim SplitData() As String
+        Dim ConnectFlag As Boolean
         Dim Byte_CMDpower(0) As Byte
         Runningcommand = True
         On Error GoTo ErrorHandle
         Call COMPortON()
-        Dispalyinfo56XX = False
+        ConnectFlag = False
         LL = ""
         Byte_CMDpower(0) = &H41
         Dim CMD1 As String = "Link 01;"
@@ -93,13 +93,13 @@ Partial Public Class Panel_LCM
             ' Any reply ending in "00;" matches, whatever comes before it. A partial reply keeps
             ' failing the test until its tail arrives, so the loop waits out the timeout rather
             ' than parsing early.
-            Dispalyinfo56XX = LL Like "*00;"
-            If Dispalyinfo56XX = True Then
+            ConnectFlag = LL Like "*00;"
+            If ConnectFlag = True Then
                 ' The first space-separated word of the reply becomes DeviceName. For a reply "ABC
                 ' 00;", DeviceName is "ABC". Panel_Connect runs before the DeviceName test in
                 ' Load, so that test depends on this value.
-                array_LED_RD_sort = LL.Split(" "c)
-                DeviceName = array_LED_RD_sort(0)
+                SplitData = LL.Split(" "c)
+                DeviceName = SplitData(0)
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
@@ -118,7 +118,7 @@ Partial Public Class Panel_LCM
         Loop
 
 
-        Dispalyinfo56XX = False
+        ConnectFlag = False
         ' The second attempt asks "Link ?;" and accepts a reply ending in "01;" instead of "00;".
         CMD1 = "Link ?;"
         If RunByInternet = False Then
@@ -129,10 +129,10 @@ Partial Public Class Panel_LCM
         TimeOutdelaytime = 3000
         T1 = Environment.TickCount
         Do
-            Dispalyinfo56XX = LL Like "*01;"
-            If Dispalyinfo56XX = True Then
-                array_LED_RD_sort = LL.Split(" "c)
-                DeviceName = array_LED_RD_sort(0)
+            ConnectFlag = LL Like "*01;"
+            If ConnectFlag = True Then
+                SplitData = LL.Split(" "c)
+                DeviceName = SplitData(0)
                 MachineType = DeviceName
                 LL = ""
                 Check_Link = True
@@ -160,10 +160,10 @@ Partial Public Class Panel_LCM
             TimeOutdelaytime = 3000
             T1 = Environment.TickCount
             Do
-                Dispalyinfo56XX = LL Like "*00;"
-                If Dispalyinfo56XX = True Then
-                    array_LED_RD_sort = LL.Split(" "c)
-                    DeviceName = array_LED_RD_sort(0)
+                ConnectFlag = LL Like "*00;"
+                If ConnectFlag = True Then
+                    SplitData = LL.Split(" "c)
+                    DeviceName = SplitData(0)
                     MachineType = DeviceName
                     LL = ""
                     Check_Link = True
@@ -182,7 +182,7 @@ Partial Public Class Panel_LCM
         End If
 
         LL = ""
-        Dispalyinfo56XX = False
+        ConnectFlag = False
 
         System.Windows.Forms.Application.DoEvents()
         Call COMPortOFF()
@@ -203,13 +203,13 @@ ErrorHandle:
     End Sub
     Sub Panel_source_status_LED_check_5688()
         Dim X1 As Integer
-        Dim Formatfasterthanmediacha As Boolean
+        Dim b_OK As Boolean
         Dim Byte_CMDpower(0) As Byte
         On Error GoTo ErrorHandle
         Runningcommand = True
         Call COMPortON()
 
-        Formatfasterthanmediacha = False
+        b_OK = False
         ' This flag is set before the query is sent, so it stays True even when no reply arrives.
         Panel_LED_Checked = True
         InBytereturnValue = 0
@@ -219,19 +219,19 @@ ErrorHandle:
         Dim H As Integer
         Dim T1 As Integer
         CMD3 = 0
-        Dim CMD1s As String = "ActiveSource ?;"
+        Dim SendString As String = "ActiveSource ?;"
         If RunByInternet = False Then
-            SwitchAP1.SerialPort1.Write(CMD1s)
+            SwitchAP1.SerialPort1.Write(SendString)
         Else
-            SwitchAP1.WskClient.SendData(CMD1s)
+            SwitchAP1.WskClient.SendData(SendString)
         End If
 
         H = 0
         T1 = Environment.TickCount
         Do
             ' This matches as soon as LL starts with "ActiveSource" and ends with ";".
-            Formatfasterthanmediacha = LL Like "ActiveSource*;"
-            If Formatfasterthanmediacha = True Then
+            b_OK = LL Like "ActiveSource*;"
+            If b_OK = True Then
                 ' Each source takes a two-digit field, starting right after "ActiveSource " at
                 ' index 13. Source n reads index 13 + 2*(n-1), so source 8 reads index 27 and the
                 ' reply needs at least 29 characters. A shorter reply makes Substring throw and
@@ -294,7 +294,7 @@ ErrorHandle:
             System.Windows.Forms.Application.DoEvents()
         Loop
         LL = ""
-        Formatfasterthanmediacha = False
+        b_OK = False
 
         ' The success path does not call COMPortOFF. Only the error path below closes the port.
         Runningcommand = False
@@ -306,12 +306,12 @@ ErrorHandle:
     End Sub
 
     Sub Panel_number_LED_Windows_check_5688()
-        Dim Formatfasterthanmediacha As Boolean
+        Dim b_OK As Boolean
         Dim Byte_CMDpower(0) As Byte
         Runningcommand = True
         On Error GoTo ErrorHandle
         Call COMPortON()
-        Formatfasterthanmediacha = False
+        b_OK = False
 
         Dim H As Integer
         Dim T1 As Integer
@@ -320,16 +320,16 @@ ErrorHandle:
         Dim CMD52, CMD53 As Object
         CMD52 = 0
 
-        Dim CMD53s As String = "OutputAll ?;"
+        Dim SendString As String = "OutputAll ?;"
         If RunByInternet = False Then
-            SwitchAP1.SerialPort1.Write(CMD53s)
+            SwitchAP1.SerialPort1.Write(SendString)
         Else
-            SwitchAP1.WskClient.SendData(CMD53s)
+            SwitchAP1.WskClient.SendData(SendString)
         End If
         T1 = Environment.TickCount
         Do
-            Formatfasterthanmediacha = LL Like "OutputAll*;"
-            If Formatfasterthanmediacha = True Then
+            b_OK = LL Like "OutputAll*;"
+            If b_OK = True Then
                 ' Output fields are two digits each, starting after "OutputAll " at index 10.
                 ' Output n reads index 10 + 2*(n-1), so output 8 reads index 24.
                 X1 = Val(LL.Substring(10, 2))
@@ -396,7 +396,7 @@ ErrorHandle:
         ' LL is cleared whether or not a reply came, so the next query starts from an empty
         ' buffer.
         LL = ""
-        Formatfasterthanmediacha = False
+        b_OK = False
 
         Runningcommand = False
         Exit Sub

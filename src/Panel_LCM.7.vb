@@ -379,11 +379,11 @@ Partial Public Class Panel_LCM
         PowerStaus = ""
         LL = ""
         n = 0
-        Dim outstring5722 As String = "Power ?;"
+        Dim SendString As String = "Power ?;"
         If RunByInternet = False Then
-            SwitchAP1.SerialPort1.Write(outstring5722)
+            SwitchAP1.SerialPort1.Write(SendString)
         Else
-            SwitchAP1.WskClient.SendData(outstring5722)
+            SwitchAP1.WskClient.SendData(SendString)
         End If
 
         cmddelay = Environment.TickCount
@@ -427,11 +427,11 @@ Checkerror:
         LL = ""
 
         n = 0
-        Dim outstring5722 As String = "Lock ?;"
+        Dim SendString As String = "Lock ?;"
         If RunByInternet = False Then
-            SwitchAP1.SerialPort1.Write(outstring5722)
+            SwitchAP1.SerialPort1.Write(SendString)
         Else
-            SwitchAP1.WskClient.SendData(outstring5722)
+            SwitchAP1.WskClient.SendData(SendString)
         End If
 
         cmddelay = Environment.TickCount
@@ -539,11 +539,11 @@ Checkerror:
         ' sent.
         If PowerStaus = "OFF" Then
             Terminate = 0
-            Dim outstring5722 As String = "Power 01;"
+            Dim SendString As String = "Power 01;"
             If RunByInternet = False Then
-                SwitchAP1.SerialPort1.Write(outstring5722)
+                SwitchAP1.SerialPort1.Write(SendString)
             Else
-                SwitchAP1.WskClient.SendData(outstring5722)
+                SwitchAP1.WskClient.SendData(SendString)
             End If
 
             cmddelay = Environment.TickCount
@@ -570,11 +570,11 @@ Checkerror:
             Loop
         ElseIf PowerStaus = "ON" Then
             Terminate = 0
-            Dim outstring5722 As String = "Power 00;"
+            Dim SendString As String = "Power 00;"
             If RunByInternet = False Then
-                SwitchAP1.SerialPort1.Write(outstring5722)
+                SwitchAP1.SerialPort1.Write(SendString)
             Else
-                SwitchAP1.WskClient.SendData(outstring5722)
+                SwitchAP1.WskClient.SendData(SendString)
             End If
 
             cmddelay = Environment.TickCount
