@@ -23,7 +23,6 @@ Partial Public Class Panel_LCM
 		COMPortON()
 		display = False
 		LL = ""
-		Dim BUmd5B As Object = 0
 		Dim command As String
         command = "Recall" & dest_source & " ?;"
         If RunByInternet = False Then
@@ -105,7 +104,6 @@ exiterror:
 		display = False
 		LL = ""
 		LL = ""
-		Dim BUmd5B As Object = 0
 		Dim command As String
         command = "Memory " & dest_source & ";"
         If RunByInternet = False Then
@@ -254,7 +252,6 @@ exiterror:
         Dim command As String
 		display = False
 		LL = ""
-		Dim BUmd5B As Object = 0
 		
 		' LOCKPress True sends "Lock 01;". A " 00;" reply sets LOCK_Return True, while a " 01;"
 		' reply or a timeout both leave it False.
@@ -306,7 +303,6 @@ exiterror:
 		COMPortON()
 		display = False
 		LL = ""
-		Dim BUmd5B As Object = 0
 		
 		command = "OutputAll 00;"
         If RunByInternet = False Then
@@ -372,7 +368,6 @@ exiterror:
         Dim command As String
 		display = False
 		LL = ""
-		Dim BUmd5B As Object = 0
 		
 		' Finalimage is prefixed with a single "0", so a source of "5" gives "OutputAll 05;". The
 		' indicators and arrays are not updated here.
@@ -424,7 +419,6 @@ exiterror:
         ' out. Clearing LL after each wait keeps one reply from being read as the answer to the
         ' next command.
         For i = 0 To DestnationNumber - 1
-            Dim BUmd5B As Object = 0
             If CurrentLEDnumber(i) = "0" Then
                 ' An output that is off is sent with input 00. For i = 2 this gives
                 ' "Output03 00;", while the routed form below gives "Output03 05;" for source "5".
@@ -531,7 +525,6 @@ exiterror:
         COMPortON()
         display = False
         LL = ""
-        Dim BUmd5B As Object = 0
 
         command = "EDID ?" & ";"
         If RunByInternet = False Then
@@ -575,7 +568,6 @@ exiterror:
         COMPortON()
         display = False
         LL = ""
-        Dim BUmd5B As Object = 0
 
         ' No space is inserted, so Set5688EDID_CH is appended directly after "EDID".
         command = "EDID" & Set5688EDID_CH & ";"
@@ -622,10 +614,8 @@ exiterror:
         COMPortON()
         display = False
         LL = ""
-        Dim BUmd5B As Object
 
         EDIDchannel = ""
-        BUmd5B = 0
 
         ' Selected sources are appended in ascending order as two-digit codes. With sources 1 and
         ' 3 pressed, the command becomes "Learn" & EDID_Learning_D_Presss & " 0103;". With none
@@ -719,7 +709,6 @@ exiterror:
         ' Finalimage "5", the command is "Output03 05;".
         For i = 0 To 7
             If DesPress(i) = True Then
-                Dim BUmd5B As Object = 0
 
                 command = "Output0" & i + 1 & " 0" & Finalimage & ";"
 
