@@ -545,10 +545,10 @@ Partial Public Class SwitchAP1
     ''' handlers can run meanwhile.
     ''' </summary>
     Private Sub Delay3S()
-        Dim jjd As Integer
-        jjd = Environment.TickCount
+        Dim StartTime As Integer
+        StartTime = Environment.TickCount
         Do
-            If Environment.TickCount - jjd >= 1000 Then
+            If Environment.TickCount - StartTime >= 1000 Then
                 Exit Do
             End If
             Application.DoEvents()
@@ -558,10 +558,10 @@ Partial Public Class SwitchAP1
     ''' Waits 300 ms in the same way as Delay3S.
     ''' </summary>
     Private Sub Delay1S()
-        Dim jjd As Integer
-        jjd = Environment.TickCount
+        Dim StartTime As Integer
+        StartTime = Environment.TickCount
         Do
-            If Environment.TickCount - jjd >= 300 Then
+            If Environment.TickCount - StartTime >= 300 Then
                 Exit Do
             End If
             Application.DoEvents()
@@ -571,10 +571,10 @@ Partial Public Class SwitchAP1
     ''' Waits 100 ms in the same way as Delay3S.
     ''' </summary>
     Private Sub Delay0S()
-        Dim jjd As Integer
-        jjd = Environment.TickCount
+        Dim StartTime As Integer
+        StartTime = Environment.TickCount
         Do
-            If Environment.TickCount - jjd >= 100 Then
+            If Environment.TickCount - StartTime >= 100 Then
                 Exit Do
             End If
             Application.DoEvents()
@@ -607,10 +607,10 @@ Partial Public Class SwitchAP1
                     If LL = RxR(i) Then
                         Exit Do
                     Else
-                        Dim jjd As Integer
-                        jjd = Environment.TickCount
+                        Dim StartTime As Integer
+                        StartTime = Environment.TickCount
                         Do
-                            If Environment.TickCount - jjd >= 3000 Then
+                            If Environment.TickCount - StartTime >= 3000 Then
                                 outr1(i) = 0
                                 Exit Do
                             End If
@@ -653,8 +653,8 @@ L0:
             Else
                 WskClient.SendData(Loutports)
             End If
-            Dim KKD As Integer
-            KKD = Environment.TickCount
+            Dim StartTime As Integer
+            StartTime = Environment.TickCount
             Do
                 ' Only DeviceName followed by " 00;" draws the route and marks it confirmed. "
                 ' 01;" ends the wait with nothing drawn, and so does passing TimeOutdelaytime
@@ -676,7 +676,7 @@ L0:
                 ElseIf LL = DeviceName & " 01" & ";" Then
                     Exit Do
                 Else
-                    If Environment.TickCount - KKD >= TimeOutdelaytime Then
+                    If Environment.TickCount - StartTime >= TimeOutdelaytime Then
                         Exit Do
                     End If
                 End If
