@@ -701,7 +701,7 @@ Fix:
             outr2(i) = 0
         Next
 
-        Call Just_SendOutr1_1()
+        Call Just_DrawOutr1()
         Runningcommand = False
         Exit Sub
 Fix:

@@ -508,7 +508,7 @@ L0:
             AllButton.BackgroundImage = My.Resources.ALL_ON
 
             ' prevtemp snapshots the routing when ALL starts. Leaving ALL restores both arrays
-            ' from it and sends the result.
+            ' from it and redraws them.
             For i = 0 To 7
                 prevtemp(i) = outr1(i)
             Next i
@@ -527,7 +527,7 @@ L0:
             Next i
 
             PictureBox3.Refresh()
-            Just_SendOutr1_1()
+            Just_DrawOutr1()
 
             AllButton.BackgroundImage = My.Resources.ALL1
 
@@ -594,7 +594,7 @@ L0:
             Next i
 
             PictureBox3.Refresh()
-            Just_SendOutr1_1()
+            Just_DrawOutr1()
 
             ALLon = False
 
@@ -674,7 +674,7 @@ L0:
             LineInOffx()
             LineOutOffx()
             PictureBox3.Refresh()
-            Just_SendOutr1_1()
+            Just_DrawOutr1()
             ALLon = False
             dest_source = "na"
 

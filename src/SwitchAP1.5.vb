@@ -82,8 +82,8 @@ L1:
     End Sub
 
     ''' <summary>
-    ''' Reads the input on each output from the device into outr1, outr2 and prevtemp, then sends it
-    ''' with Just_SendOutr1_1.
+    ''' Reads the input on each output from the device into outr1, outr2 and prevtemp, then draws it
+    ''' with Just_DrawOutr1.
     ''' </summary>
     Sub CheckBoardStatus() 'Check All Outputs Connection's
         Dim CheckXend, N As Integer
@@ -126,7 +126,7 @@ Loop1:
                 outr2(i) = 0
             Next i
             PictureBox3.Refresh()
-            Call Just_SendOutr1_1()
+            Call Just_DrawOutr1()
         Else
 
             If Environment.TickCount - CheckXend < 1000 Then GoTo Loop1

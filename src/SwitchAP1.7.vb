@@ -793,7 +793,7 @@ L0:
     ''' Draws every non-zero route in outr1 and marks it confirmed without sending anything to the
     ''' device.
     ''' </summary>
-    Private Sub Just_SendOutr1_1()
+    Private Sub Just_DrawOutr1()
         On Error GoTo L0
         LineInOffx()
         LineOutOffx()
