@@ -1,4 +1,0 @@
-Partial Public Class SwitchAP1
-    Inherits System.Windows.Forms.Form
-
-End Class
