@@ -29,9 +29,9 @@ Partial Public Class Panel_new
                     And CurrentLEDnumber(4) = "0" And CurrentLEDnumber(5) = "0" And CurrentLEDnumber(6) = "0" And CurrentLEDnumber(7) = "0" Then
 
                     Turn_Off_Output_Channels_5688()
-                ElseIf (CLng(CurrentLEDnumber(0)) = CLng(CurrentLEDnumber(1)) _
-                And CLng(CurrentLEDnumber(1)) = CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(2)) = CLng(CurrentLEDnumber(3)) And CLng(CurrentLEDnumber(3)) = CLng(CurrentLEDnumber(4)) And CLng(CurrentLEDnumber(4)) = CLng(CurrentLEDnumber(5)) _
-                And CLng(CurrentLEDnumber(5)) = CLng(CurrentLEDnumber(6)) And CLng(CurrentLEDnumber(6)) = CLng(CurrentLEDnumber(7))) Then
+                ElseIf CurrentLEDnumber(0) = CurrentLEDnumber(1) And CurrentLEDnumber(1) = CurrentLEDnumber(2) And CurrentLEDnumber(2) = CurrentLEDnumber(3) _
+                And CurrentLEDnumber(3) = CurrentLEDnumber(4) And CurrentLEDnumber(4) = CurrentLEDnumber(5) And CurrentLEDnumber(5) = CurrentLEDnumber(6) _
+                And CurrentLEDnumber(6) = CurrentLEDnumber(7) Then
                     ' This branch is taken when all eight source numbers are equal. For example,
                     ' all set to 2 use OutputAll, while sources 1 and 2 differ and
                     ' fall through to per-output routing.
@@ -42,8 +42,8 @@ Partial Public Class Panel_new
             ElseIf DestnationNumber = 4 Then
                 If CurrentLEDnumber(0) = "0" And CurrentLEDnumber(1) = "0" And CurrentLEDnumber(2) = "0" And CurrentLEDnumber(3) = "0" Then
                     Turn_Off_Output_Channels_5688()
-                ElseIf (CLng(CurrentLEDnumber(0)) = CLng(CurrentLEDnumber(1)) _
-                And CLng(CurrentLEDnumber(1)) = CLng(CurrentLEDnumber(2)) And CLng(CurrentLEDnumber(2)) = CLng(CurrentLEDnumber(3))) Then
+                ElseIf CurrentLEDnumber(0) = CurrentLEDnumber(1) And CurrentLEDnumber(1) = CurrentLEDnumber(2) _
+                And CurrentLEDnumber(2) = CurrentLEDnumber(3) Then
                     ' The same rule applies to four outputs. Sources 3, 3, 3, 3 are equal and use
                     ' OutputAll, while 1, 2, 1, 2 differ and are routed one by one.
                     Destnation_ALL_out()
