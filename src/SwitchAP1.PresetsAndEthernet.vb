@@ -36,17 +36,18 @@ Partial Public Class SwitchAP1
         Timeout = Environment.TickCount
         ' Wait for response
         Do
-            ' On " 00;" every output is redrawn from outr1. A 0 draws nothing; any other outr1(i)
-            ' must be 1 to 8 because it indexes both LineInY and the COut column.
+            ' On " 00;" every output is redrawn from outr1. Its row is cleared; a 0 then draws
+            ' nothing, and any other outr1(i) must be 1 to 8 because it indexes both LineInY and the
+            ' COut column.
             If LL = DeviceName & " 00;" Then
                 For i = 0 To DestnationNumber - 1
                     Application.DoEvents()
+                    For j = 0 To 7
+                        COut(i, j).Image = My.Resources.z324
+                    Next j
                     If outr1(i) <> 0 Then
                         g = PictureBox3.CreateGraphics()
                         g.DrawLine(Penblue, 0, LineInY(outr1(i) - 1), 210, LineOutY(i))
-                        For j = 0 To 7
-                            COut(i, j).Image = My.Resources.z324
-                        Next j
                         COut(i, (outr1(i) - 1)).Image = My.Resources.z323
                     End If
                     Application.DoEvents()
