@@ -690,9 +690,10 @@ L0:
             Runningcommand = False
             Exit Sub
         End If
-' L0 is reached on any error and also when Check_Link is False. It resets the toolbar, closes the
-' port and clears CrossSerialCheck.
+' L0 is reached on any error and also when Check_Link is False. It resets the toolbar, clears
+' Runningcommand, closes the port and clears CrossSerialCheck.
 L0:
+        Runningcommand = False
         ToolB.BackgroundImage = My.Resources.BlackText
         Application.DoEvents()
         COMPortOFF()

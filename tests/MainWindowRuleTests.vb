@@ -88,4 +88,15 @@ Public Class MainWindowRuleTests
                 Assert.Equal(0, main.outr2(4))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CrosspointClickBeforeLinkingLeavesNoCommandRunning()
+        Ui.Run(Ui.Settings,
+            Sub()
+                Dim main = Ui.MainWindow()
+                main.KBCMenu.PerformClick()
+                main.i3o5.PerformClick()
+                Assert.False(SwitchAP.Module1.Runningcommand)
+            End Sub)
+    End Sub
 End Class
