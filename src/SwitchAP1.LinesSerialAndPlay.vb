@@ -287,13 +287,15 @@ Partial Public Class SwitchAP1
                 DeviceName = SpliInfo(0)
                 LL = ""
                 Check_Link = True
-                ' Both exits return with Runningcommand still True and the port open. Fix is
-                ' reached only through a raised error.
+                ' Both exits clear Runningcommand and leave the port open. Fix is reached only
+                ' through a raised error.
+                Runningcommand = False
                 Exit Sub
             End If
             If Environment.TickCount - Time >= TimeOutdelaytime Then
                 LL = ""
                 Check_Link = False
+                Runningcommand = False
                 Exit Sub
             End If
 

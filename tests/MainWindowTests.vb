@@ -53,6 +53,7 @@ Public Class MainWindowTests
             Sub(device)
                 Dim main = Ui.PoweredWindow()
                 Assert.True(device.Power)
+                Assert.False(SwitchAP.Module1.Runningcommand)
                 main.PowerButton.PerformClick()
                 Assert.False(device.Power)
             End Sub)
