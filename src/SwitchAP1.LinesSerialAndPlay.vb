@@ -245,7 +245,7 @@ Partial Public Class SwitchAP1
     Private Sub KeyAs8804ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyAs8804ToolStripMenuItem.Click
 
         DeviceName = "8807"
-
+        tmrSBPD.Enabled = False
         Panel_LCM.Show()
         Me.Hide()
 
